@@ -1,0 +1,66 @@
+Partial Class fmVentasAnuales
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents gridAlbaranes As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents cmdAyuda As System.Windows.Forms.Button
+    Friend WithEvents cmdSalir As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblTitulo As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cbAnyo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents gridFacturas As System.Windows.Forms.DataGridView
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents gridPresupuestos As System.Windows.Forms.DataGridView
+    Friend WithEvents cmdActualizarAño As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalFacturas As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents totalPresupuestos As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents January As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents February As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents March As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents April As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents May As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents June As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents July As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents August As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents September As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents October As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents November As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents December As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalAlbaranes As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents lblAnyo As System.Windows.Forms.Label
+    Friend WithEvents cmdActualizarMensual As System.Windows.Forms.Button
+    Friend WithEvents cbMeses As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents gridFacturasMes As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+
+End Class

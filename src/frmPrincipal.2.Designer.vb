@@ -1,0 +1,53 @@
+Partial Class frmPrincipal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblTitulo As Label
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents cmdAyuda As Button
+    Friend WithEvents cmdSalir As Button
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents cbAnyoPresupuesto As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents cbMesPresupuesto As ComboBox
+    Friend WithEvents lblMesPresupuesto As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents frGastos As Panel
+    Friend WithEvents cmdAmpliarGastos As Button
+    Friend WithEvents Label5 As Label
+    Friend WithEvents frPresupuestos As Panel
+    Friend WithEvents cmdAmpliarPresupuestos As Button
+    Friend WithEvents frFacturas As Panel
+    Friend WithEvents cmdAmpliarFacturas As Button
+    Friend WithEvents frSelPresupuestos As Panel
+    Friend WithEvents cmdAnualPresupuesto As Button
+    Friend WithEvents cmdMensualPresupuesto As Button
+    Friend WithEvents timerPresupuestos As Timer
+    Friend WithEvents frSelFacturas As Panel
+    Friend WithEvents cbAnyoFactura As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents cbMesFactura As ComboBox
+    Friend WithEvents lblMesFactura As Label
+    Friend WithEvents cmdAnualFacturas As Button
+    Friend WithEvents cmdMensualFacturas As Button
+    Friend WithEvents chartFacturas As DataVisualization.Charting.Chart
+    Friend WithEvents Chartgastos As DataVisualization.Charting.Chart
+    Friend WithEvents chartComparativa As DataVisualization.Charting.Chart
+    Friend WithEvents cmdCambiaPresupuestos As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents cmdCambiaFacturas As Button
+    Friend WithEvents cmdCambiaComparativa As Button
+    Friend WithEvents cmdAmpliarComparativa As Button
+    Friend WithEvents frComparativa As Panel
+    Friend WithEvents timerFacturas As Timer
+    Friend WithEvents frSelGastos As Panel
+    Friend WithEvents cbAnyoGasto As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents cbMesGastos As ComboBox
+    Friend WithEvents lblMesGastos As Label
+    Friend WithEvents cmdAnualGastos As Button
+    Friend WithEvents cmdMensualGastos As Button
+    Friend WithEvents timerGastos As Timer
+End Class
