@@ -41,12 +41,12 @@ Partial Public Class frmPrincipal
                 Dim devolucion As String = EmbeddedStrings.ReadString(19059)
                 sSql = EmbeddedStrings.ReadString(19062) & clave & EmbeddedStrings.ReadString(19135) & fecha.Year & EmbeddedStrings.ReadString(6956) & fecha.Month
 
-                If SalesData.idCliente > EmbeddedData.ReadInt32(10024) Then
-                    sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                    If SalesData.tienda > EmbeddedData.ReadInt32(10028) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                If _dbConnection.idCliente > EmbeddedData.ReadInt32(10024) Then
+                    sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                    If _dbConnection.tienda > EmbeddedData.ReadInt32(10028) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                 End If
 
-                Dim tabla_cuantos As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                Dim tabla_cuantos As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                 If tabla_cuantos.Read() Then
                     total += IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10032), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607)))
                     devolucion = FormatNumber(IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10036), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10040), CType(EmbeddedData.ReadInt32(10044), TriState), CType(EmbeddedData.ReadInt32(10048), TriState), CType(EmbeddedData.ReadInt32(10052), TriState))
@@ -64,12 +64,12 @@ Partial Public Class frmPrincipal
                     Dim devolucion As String = EmbeddedStrings.ReadString(19059)
                     sSql = EmbeddedStrings.ReadString(19062) & tabla & EmbeddedStrings.ReadString(19135) & siguienteano.Year & EmbeddedStrings.ReadString(6956) & siguienteano.Month
 
-                    If SalesData.idCliente > EmbeddedData.ReadInt32(10156) Then
-                        sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                        If SalesData.tienda > EmbeddedData.ReadInt32(10160) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                    If _dbConnection.idCliente > EmbeddedData.ReadInt32(10156) Then
+                        sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                        If _dbConnection.tienda > EmbeddedData.ReadInt32(10160) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                     End If
 
-                    Dim tabla_cuantos As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                    Dim tabla_cuantos As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                     If tabla_cuantos.Read() Then
                         total += IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10164), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607)))
                         devolucion = FormatNumber(IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10168), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10172), CType(EmbeddedData.ReadInt32(10176), TriState), CType(EmbeddedData.ReadInt32(10180), TriState), CType(EmbeddedData.ReadInt32(10184), TriState))
@@ -88,13 +88,13 @@ Partial Public Class frmPrincipal
             For i = EmbeddedData.ReadInt32(10268) To DateTime.DaysInMonth(Date.Now.Year, Date.Now.Month) Step EmbeddedData.ReadInt32(10364)
                 sSql = EmbeddedStrings.ReadString(19233) & clave & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
-                If SalesData.idCliente > EmbeddedData.ReadInt32(10308) Then
-                    sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                    If SalesData.tienda > EmbeddedData.ReadInt32(10312) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                If _dbConnection.idCliente > EmbeddedData.ReadInt32(10308) Then
+                    sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                    If _dbConnection.tienda > EmbeddedData.ReadInt32(10312) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                 End If
                 sSql += EmbeddedStrings.ReadString(19463)
 
-                Dim tabla_cuantos As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                Dim tabla_cuantos As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                 If tabla_cuantos.Read() Then
                     total += IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10316), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607)))
                     Dim devolucion As String = FormatNumber(IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10320), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10324), CType(EmbeddedData.ReadInt32(10328), TriState), CType(EmbeddedData.ReadInt32(10332), TriState), CType(EmbeddedData.ReadInt32(10336), TriState))
@@ -107,13 +107,13 @@ Partial Public Class frmPrincipal
                 For i = EmbeddedData.ReadInt32(10380) To ultimoDia Step EmbeddedData.ReadInt32(10460)
                     sSql = EmbeddedStrings.ReadString(19233) & tabla & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
-                    If SalesData.idCliente > EmbeddedData.ReadInt32(10420) Then
-                        sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                        If SalesData.tienda > EmbeddedData.ReadInt32(10424) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                    If _dbConnection.idCliente > EmbeddedData.ReadInt32(10420) Then
+                        sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                        If _dbConnection.tienda > EmbeddedData.ReadInt32(10424) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                     End If
                     sSql += EmbeddedStrings.ReadString(19463)
 
-                    Dim tabla_cuantosElab As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                    Dim tabla_cuantosElab As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                     If tabla_cuantosElab.Read() Then
                         total += IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10428), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607)))
                         Dim devolucionElb As String = FormatNumber(IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10432), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10436), CType(EmbeddedData.ReadInt32(10440), TriState), CType(EmbeddedData.ReadInt32(10444), TriState), CType(EmbeddedData.ReadInt32(10448), TriState))
@@ -129,12 +129,12 @@ Partial Public Class frmPrincipal
 
             For i = EmbeddedData.ReadInt32(10464) To EmbeddedData.ReadInt32(10580) Step EmbeddedData.ReadInt32(10576)
                 sSql = EmbeddedStrings.ReadString(19062) & clave & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & i
-                If SalesData.idCliente > EmbeddedData.ReadInt32(10496) Then
-                    sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                    If SalesData.tienda > EmbeddedData.ReadInt32(10500) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                If _dbConnection.idCliente > EmbeddedData.ReadInt32(10496) Then
+                    sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                    If _dbConnection.tienda > EmbeddedData.ReadInt32(10500) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                 End If
 
-                Dim tabla_cuantos As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                Dim tabla_cuantos As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                 If tabla_cuantos.Read() Then
                     total += IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10504), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607)))
                     Dim devolucion As String = FormatNumber(IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10508), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10512), CType(EmbeddedData.ReadInt32(10516), TriState), CType(EmbeddedData.ReadInt32(10520), TriState), CType(EmbeddedData.ReadInt32(10524), TriState))
@@ -149,12 +149,12 @@ Partial Public Class frmPrincipal
 
                 For i = EmbeddedData.ReadInt32(10592) To EmbeddedData.ReadInt32(10672) Step EmbeddedData.ReadInt32(10668)
                     sSql = EmbeddedStrings.ReadString(19062) & tabla & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & i
-                    If SalesData.idCliente > EmbeddedData.ReadInt32(10624) Then
-                        sSql += EmbeddedStrings.ReadString(5561) & SalesData.idCliente
-                        If SalesData.tienda > EmbeddedData.ReadInt32(10628) Then sSql += EmbeddedStrings.ReadString(5596) & SalesData.tienda
+                    If _dbConnection.idCliente > EmbeddedData.ReadInt32(10624) Then
+                        sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
+                        If _dbConnection.tienda > EmbeddedData.ReadInt32(10628) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
                     End If
 
-                    Dim tabla_cuantosElab As DataTableReader = SalesData.ConsultaBD_DataTableReader(sSql)
+                    Dim tabla_cuantosElab As DataTableReader = _dbConnection.ConsultaBD_DataTableReader(sSql)
                     If tabla_cuantosElab.Read() Then
                         total += IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10632), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607)))
                         Dim devolucionElb As String = FormatNumber(IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10636), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10640), CType(EmbeddedData.ReadInt32(10644), TriState), CType(EmbeddedData.ReadInt32(10648), TriState), CType(EmbeddedData.ReadInt32(10652), TriState))

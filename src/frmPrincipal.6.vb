@@ -64,7 +64,7 @@ Partial Public Class frmPrincipal
 			sql = sql & " WHERE IdCliente=" & _dbConnection.idCliente
 			If _dbConnection.tienda > 0 Then sql = sql & " AND IdTienda=" & _dbConnection.tienda
 		End If
-		sql &= " ORDER BY YEAR(Fecha) DESC"
+		sql &= " ORDER BY YEAR(FechaF) DESC"
 		dt = _dbConnection.ConsultaBD_DataTableReader(sql)
 		While dt.Read
 			cbAnyoGasto.Items.Add(dt("Anyo"))

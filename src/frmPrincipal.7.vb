@@ -247,6 +247,16 @@ Partial Public Class frmPrincipal
         generarChartPresupuestos(Chartgastos)
     End Sub
 
+    ''' <summary>
+    ''' Switches every series of the chart it is given between bars and lines.
+    ''' </summary>
+    Private Sub generarChartPresupuestos(grafica As Chart)
+        For Each serie As Series In grafica.Series
+            serie.ChartType = If(serie.ChartType = SeriesChartType.Line, SeriesChartType.Column, SeriesChartType.Line)
+        Next
+        grafica.Invalidate()
+    End Sub
+
     Private Sub ResizeDeliveryNotesPanel(sender As Object, e As EventArgs) Handles timerAlbaranes.Tick
         If _featureFlagOne = True Then
             If frAlbaranes.Height + frAlbaranes.Top > frComparativa.Top Then

@@ -35,6 +35,15 @@ Partial Public Class frmPrincipal
     Private _components As System.ComponentModel.IContainer
 
     ''' <summary>
+    ''' The program's configuration values, the same hidden data that Embedded reads.
+    ''' </summary>
+    Public Shared ReadOnly Property arrayConfiguracion(indice As Integer) As String
+        Get
+            Return Embedded.EmbeddedStrings.ReadString(indice)
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Takes the database connection plus the disco and proc values. Every field is filled before
     ''' LoadForm runs, so anything LoadForm reads already holds these values.
     ''' </summary>

@@ -21,7 +21,7 @@ Partial Public Class frmVentasDia
     ''' </summary>
     Private Sub ResizeAndColorize()
 
-        InicializarbWMI()
+        InitializeComponent()
 
 
         ''Redimensionamos el formulario

@@ -19,7 +19,7 @@ Partial Public Class frmVentasDia
         Select Case _pendingText
             Case "Devoluciones"
                 colBlanco = "Devoluciones_dia"
-                If _allowVipSelection And SalesData.idCliente = 0 Then
+                If _allowVipSelection And _connection.idCliente = 0 Then
                     gridVentas.Columns("Total_Ventas_Varias").Visible = True
                     frBuscarCodigo.Visible = True
                 End If
@@ -60,27 +60,27 @@ Partial Public Class frmVentasDia
                 & Format(Me.dtpDesde.Value, _connectionLabel) & "' AND '" & Format(Me.dtpHasta.Value, _connectionLabel) & "'"
         End If
 
-        If _allowVipSelection AndAlso SalesData.idCliente = 0 Then
+        If _allowVipSelection AndAlso _connection.idCliente = 0 Then
             ' Without a chosen customer, returns are kept only when they match a row in
             ' Clientes.
             If _pendingText = "Devoluciones" Then sql &= " AND C.id_cliente IS NOT NULL"
         End If
 
-        If SalesData.idCliente > 0 Then
+        If _connection.idCliente > 0 Then
             ' The condition on C.id_cliente also drops rows that have no matching customer.
             ' The shop filter is applied only when a customer is chosen.
-            sql = sql & " AND " & colBlanco & ".Id_Cliente=" & SalesData.idCliente & " AND C.id_cliente=" & SalesData.idCliente
-            If SalesData.tienda > 0 Then
-                sql = sql & " AND " & colBlanco & ".Tienda=" & SalesData.tienda & " AND C.tienda=" & SalesData.tienda
+            sql = sql & " AND " & colBlanco & ".Id_Cliente=" & _connection.idCliente & " AND C.id_cliente=" & _connection.idCliente
+            If _connection.tienda > 0 Then
+                sql = sql & " AND " & colBlanco & ".Tienda=" & _connection.tienda & " AND C.tienda=" & _connection.tienda
             End If
         End If
 
         ' Ordering by ticket makes the row numbers follow ticket order.
         sql = sql & " ORDER BY " & colBlanco & ".Id_Ticket"
 
-        Dim dsVentas As DataTable = SalesData.ConsultaBD_DataTable(sql)
+        Dim dsVentas As DataTable = _connection.ConsultaBD_DataTable(sql)
         gridVentas.DataSource = dsVentas
-        If _allowVipSelection And SalesData.idCliente = 0 Then _salesBindingSource.DataSource = dsVentas
+        If _allowVipSelection And _connection.idCliente = 0 Then _salesBindingSource.DataSource = dsVentas
 
         Dim linea As Integer = 0
         For Each row As DataGridViewRow In gridVentas.Rows
@@ -117,7 +117,7 @@ Partial Public Class frmVentasDia
                 End If
             End If
 
-            If _allowVipSelection AndAlso SalesData.idCliente = 0 Then
+            If _allowVipSelection AndAlso _connection.idCliente = 0 Then
 
                 If _pendingText = "Devoluciones" Then
                     Dim ticket As Long = row.Cells("Id_Ticket").Value
@@ -145,7 +145,7 @@ Partial Public Class frmVentasDia
 
         gridVentas.ClearSelection()
 
-        If _allowVipSelection AndAlso SalesData.idCliente = 0 Then gridVentas.Columns("Firma_Audi").Visible = True
+        If _allowVipSelection AndAlso _connection.idCliente = 0 Then gridVentas.Columns("Firma_Audi").Visible = True
         ' Runs after the loop so the totals include the negated breakdown amounts.
         LoadStatistics()
 

@@ -31,13 +31,13 @@ Partial Public Class frmVentasDia
 
         ' The store filter is applied only together with a customer; a store without a customer is
         ' ignored.
-        If SalesData.idCliente > 0 Then
-            strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-            If SalesData.tienda > 0 Then
-                strSQL = strSQL & " and idtienda = " & SalesData.tienda
+        If _connection.idCliente > 0 Then
+            strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+            If _connection.tienda > 0 Then
+                strSQL = strSQL & " and idtienda = " & _connection.tienda
             End If
         End If
-        rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+        rs = _connection.ConsultaBD_DataTableReader(strSQL)
         If rs.Read Then
             ' SUM returns NULL when no rows match, so that case shows as 0.
             totalAlbaranes = IIf(IsDBNull(rs!T), 0, rs!T)
@@ -50,13 +50,13 @@ Partial Public Class frmVentasDia
         strSQL = "select sum(totalApagar + IVA - descuento - Autodescuento) as T from ccabec where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and idPresupuesto is not null"
 
 
-        If SalesData.idCliente > 0 Then
-            strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-            If SalesData.tienda > 0 Then
-                strSQL = strSQL & " and tienda = " & SalesData.tienda
+        If _connection.idCliente > 0 Then
+            strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+            If _connection.tienda > 0 Then
+                strSQL = strSQL & " and tienda = " & _connection.tienda
             End If
         End If
-        rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+        rs = _connection.ConsultaBD_DataTableReader(strSQL)
         If rs.Read Then
             totalPresupuestos = IIf(IsDBNull(rs!T), 0, rs!T)
             txtPresupuestos.Text = FormatNumber(totalPresupuestos, 2, TriState.True, TriState.True, TriState.True)
@@ -65,13 +65,13 @@ Partial Public Class frmVentasDia
         'Facturas
         strSQL = "select sum(baseImponible + IVA - Descuento - rappel) as total from facventa where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and NumAlbaran <> ''"
 
-        If SalesData.idCliente > 0 Then
-            strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-            If SalesData.tienda > 0 Then
-                strSQL = strSQL & " and tienda = '" & SalesData.tienda & "'"
+        If _connection.idCliente > 0 Then
+            strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+            If _connection.tienda > 0 Then
+                strSQL = strSQL & " and tienda = '" & _connection.tienda & "'"
             End If
         End If
-        rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+        rs = _connection.ConsultaBD_DataTableReader(strSQL)
         If rs.Read Then
             totalFacturas = IIf(IsDBNull(rs!total), 0, rs!total)
             txtFacturas.Text = FormatNumber(totalFacturas, 2, TriState.True, TriState.True, TriState.True)
@@ -80,13 +80,13 @@ Partial Public Class frmVentasDia
         'Tickets
         If _showSummary Then
             strSQL = "select sum(total) as total from ventascabe where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and referencia like '998%'"
-            If SalesData.idCliente > 0 Then
-                strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-                If SalesData.tienda > 0 Then
-                    strSQL = strSQL & " and idtienda = " & SalesData.tienda
+            If _connection.idCliente > 0 Then
+                strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+                If _connection.tienda > 0 Then
+                    strSQL = strSQL & " and idtienda = " & _connection.tienda
                 End If
             End If
-            rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+            rs = _connection.ConsultaBD_DataTableReader(strSQL)
             If rs.Read Then
                 totalTickets = IIf(IsDBNull(rs!total), 0, rs!total)
                 txtTickets.Text = FormatNumber(totalTickets, 2, TriState.True, TriState.True, TriState.True)
@@ -102,26 +102,26 @@ Partial Public Class frmVentasDia
             strSQL = "select sum(totalApagar + IVA - descuento - Autodescuento) as T from ventascabe where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and NumAlbaran <> ''"
 
 
-            If SalesData.idCliente > 0 Then
-                strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-                If SalesData.tienda > 0 Then
-                    strSQL = strSQL & " and idtienda = '" & SalesData.tienda & "'"
+            If _connection.idCliente > 0 Then
+                strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+                If _connection.tienda > 0 Then
+                    strSQL = strSQL & " and idtienda = '" & _connection.tienda & "'"
                 End If
             End If
-            rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+            rs = _connection.ConsultaBD_DataTableReader(strSQL)
             If rs.Read Then
                 totalModificadas = IIf(IsDBNull(rs!T), 0, rs!T)
                 txtModificadas.Text = FormatNumber(totalModificadas, 2, TriState.True, TriState.True, TriState.True)
             End If
             strSQL = "select sum(baseImponible + IVA - Descuento - rappel) as total from facventa where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and NumAlbaran <> ''"
 
-            If SalesData.idCliente > 0 Then
-                strSQL = strSQL & " and Cliente_id = " & SalesData.idCliente
-                If SalesData.tienda > 0 Then
-                    strSQL = strSQL & " and tienda = '" & SalesData.tienda & "'"
+            If _connection.idCliente > 0 Then
+                strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
+                If _connection.tienda > 0 Then
+                    strSQL = strSQL & " and tienda = '" & _connection.tienda & "'"
                 End If
             End If
-            rs = SalesData.ConsultaBD_DataTableReader(strSQL)
+            rs = _connection.ConsultaBD_DataTableReader(strSQL)
             If rs.Read Then
                 totalModificadas = totalModificadas - IIf(IsDBNull(rs!total), 0, rs!total)
                 txtModificadas.Text = FormatNumber(totalModificadas, 2, TriState.True, TriState.True, TriState.True)

@@ -67,7 +67,7 @@ Partial Public Class frmVentasDia
 
     Private Sub OnGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridVentas.CellClick
         If gridVentas.Rows.Count > 0 Then
-            If e.RowIndex > 0 Then
+            If e.RowIndex >= 0 Then
                 Dim iColClick As Integer = e.ColumnIndex
 
                 Select Case iColClick
@@ -85,7 +85,7 @@ Partial Public Class frmVentasDia
                             ' close, including Cancel, reloads the grid and the totals.
                             If frmSelCli.ShowDialog() > 0 Then
                                 Call LoadSalesGrid()
-                                Call CalcularTotales()
+                                Call LoadStatistics()
                             End If
                         End If
 

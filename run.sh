@@ -1,0 +1,28 @@
+#!/usr/bin/env bash
+# Starts the program under Mono on its local PostgreSQL database, made from src/schema.sql when
+# missing. "./run.sh test" builds and runs the tests instead, on a database of their own.
+set -e
+cd "$(dirname "$0")"
+export PGDATA="$PWD/.pgdata" PGPORT=5433 PGHOST=localhost PGUSER=postgres
+as_postgres() { if [ "$(id -u)" = 0 ]; then su postgres -s /bin/sh -c "$*"; else sh -c "$*"; fi; }
+if [ ! -f "$PGDATA/PG_VERSION" ]; then
+    mkdir -p "$PGDATA"
+    [ "$(id -u)" = 0 ] && chown postgres "$PGDATA"
+    as_postgres "initdb -D '$PGDATA' -A trust -U postgres >/dev/null"
+fi
+as_postgres "pg_ctl status -D '$PGDATA' >/dev/null" || as_postgres "pg_ctl -D '$PGDATA' -o '-p $PGPORT -k $PGDATA' -l '$PGDATA/log' -w start >/dev/null"
+database() {
+    if ! psql -d postgres -Atc "SELECT 1 FROM pg_database WHERE datname = '$1'" | grep -q 1; then
+        createdb "$1" && psql -q -d "$1" -v ON_ERROR_STOP=1 -f src/schema.sql
+    fi
+}
+if [ "$1" = test ]; then
+    database estadisticas_pruebas
+    dotnet build tests -c Release -v q -nologo
+    xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Release/net48/Estadisticas.Tests.dll
+else
+    database estadisticas
+    dotnet build src -c Release -v q -nologo
+    cd src/bin/Release/net48
+    if [ -n "$DISPLAY" ]; then MONO_IOMAP=all mono Estadisticas.exe; else MONO_IOMAP=all xvfb-run -a mono Estadisticas.exe; fi
+fi
