@@ -16,6 +16,7 @@ database() {
         createdb "$1" && psql -q -d "$1" -v ON_ERROR_STOP=1 -f src/schema.sql
     fi
 }
+export MONO_IOMAP=all
 if [ "$1" = test ]; then
     database estadisticas_pruebas
     dotnet build tests -c Release -v q -nologo
@@ -24,5 +25,5 @@ else
     database estadisticas
     dotnet build src -c Release -v q -nologo
     cd src/bin/Release/net48
-    if [ -n "$DISPLAY" ]; then MONO_IOMAP=all mono Estadisticas.exe; else MONO_IOMAP=all xvfb-run -a mono Estadisticas.exe; fi
+    if [ -n "$DISPLAY" ]; then mono Estadisticas.exe; else xvfb-run -a mono Estadisticas.exe; fi
 fi

@@ -110,7 +110,7 @@ Partial Public Class frmPrincipal
                 totalGastos = totalGastos + IIf(IsDBNull(RC("total")), 0, RC("total"))
                 Dim valorMostrado As String = FormatNumber(IIf(IsDBNull(RC("total")), "0,00", RC("total")), 2, TriState.True, TriState.False, TriState.True)
 
-                chartComparativa.Series(1).Points.AddXY(NombreMes, valorMostrado.Replace(".", ","))
+                chartComparativa.Series(1).Points.AddXY(NombreMes, valorMostrado)
             Else
                 chartComparativa.Series(1).Points.AddXY(NombreMes, 0)
             End If
