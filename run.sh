@@ -1,9 +1,10 @@
 #!/usr/bin/env bash
 # Starts the program under Mono on its local PostgreSQL database, made from src/schema.sql when
-# missing. "./run.sh test" builds and runs the tests instead, on a database of their own.
+# missing. "./run.sh test" builds and runs the tests instead, on a database of their own made anew.
 set -e
 cd "$(dirname "$0")"
-export PGDATA="$PWD/.pgdata" PGPORT=5433 PGHOST=localhost PGUSER=postgres
+export PATH="$(ls -d /usr/lib/postgresql/*/bin | tail -n 1):$PATH" MONO_IOMAP=all
+export PGDATA="${PGDATA:-/var/tmp/estadisticas-pg}" PGPORT=5433 PGHOST=localhost PGUSER=postgres
 as_postgres() { if [ "$(id -u)" = 0 ]; then su postgres -s /bin/sh -c "$*"; else sh -c "$*"; fi; }
 if [ ! -f "$PGDATA/PG_VERSION" ]; then
     mkdir -p "$PGDATA"
@@ -16,8 +17,8 @@ database() {
         createdb "$1" && psql -q -d "$1" -v ON_ERROR_STOP=1 -f src/schema.sql
     fi
 }
-export MONO_IOMAP=all
 if [ "$1" = test ]; then
+    dropdb --if-exists estadisticas_pruebas
     database estadisticas_pruebas
     dotnet build tests -c Release -v q -nologo
     xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe tests/bin/Release/net48/Estadisticas.Tests.dll

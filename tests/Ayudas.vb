@@ -13,6 +13,11 @@ Public MustInherit Class Pruebas
         For Each ventana As Form In Application.OpenForms.Cast(Of Form)().ToList()
             ventana.Close()
         Next
+        ' A window whose Load failed is not among the open ones, but stays its form's instance.
+        For Each instancia In {(GetType(Estadisticas.frmPrincipal), "_activeInstance"), (GetType(Estadisticas.frmVentasDia), "_instance"),
+                               (GetType(Estadisticas.fmVentasAnuales), "_defaultInstance"), (GetType(Estadisticas.frmEstadXProducto), "_frmInstance")}
+            instancia.Item1.GetField(instancia.Item2, BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        Next
     End Sub
 End Class
 
