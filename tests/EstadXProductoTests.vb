@@ -100,6 +100,17 @@ Public Class EstadXProductoTests
         renombrar("TONER", True)
         Assert.Equal("TONER", Bd().ConsultaBD_DataTable("SELECT descripcion FROM configListaProductosNista WHERE idProducto = 1").Rows(0)(0))
         Assert.Equal(1, f.gridEstadisticas.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.HeaderCell.Value = "TONER"))
+
+        ' Rows added and deleted are saved too.
+        Responder(Sub() f.cmdConfigurarImpresoras.PerformClick(),
+                  Sub(v As frmConfigListaProductos)
+                      Dim tabla As DataTable = v.gridProductos.DataSource
+                      tabla.Rows.Add(3, "TINTA", 21, "1")
+                      tabla.Select("idProducto = 2")(0).Delete()
+                      v.cmdGuardar.PerformClick()
+                  End Sub)
+        Assert.Equal({"TINTA", "TONER"}, Bd().ConsultaBD_DataTable("SELECT descripcion FROM configListaProductosNista ORDER BY descripcion").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(10, f.gridEstadisticas.Rows.Count)
     End Sub
 
     <Fact>

@@ -106,6 +106,28 @@ Public Class VentasDiaTests
         Assert.True(f.IsDisposed)
     End Sub
 
+    ''' <summary>What the VIP selection (a hidden value) reaches: the breakdowns and the sale's move to another client.</summary>
+    <Fact>
+    Sub ElDesgloseDeUnTicketYElCambioDeClienteDeUnaVenta()
+        Datos("Ventas_dia, Breakeven_dia, Clientes, VentasCabe, ccabec, facventa",
+              "INSERT INTO Breakeven_dia (Id_Ticket, Id_Desglose, Desglose) VALUES (1, 40, 'Taza rota'), (2, 41, '')",
+              "INSERT INTO Ventas_dia (Id_Ticket, Id_Cliente) VALUES (1, 3), (2, 3)",
+              "INSERT INTO Clientes VALUES (3, 'Ana', 'Gil', 1), (9, 'Luis', 'Paz', 1)")
+        Dim f As frmVentasDia = Abrir()
+        Dim idDesglose As Long = 0
+        Dim argumentos As Object() = {"Breakeven_dia", 1L, idDesglose}
+        Assert.Equal("Taza rota", Llamar(f, "DevolucionesTaza", argumentos))
+        Assert.Equal(40L, argumentos(2))
+        Assert.Equal("Sin desglose", Llamar(f, "DevolucionesTaza", "Breakeven_dia", 2L, idDesglose))
+
+        Dim dialogo As frmSelClientesVip = frmSelClientesVip.Instance(Bd(), Nothing, Nothing, "Ana Gil", 1, Date.Today)
+        Responder(Sub() dialogo.ShowDialog(), Sub(v As frmSelClientesVip)
+                                                  v.cbClientes.SelectedValue = 9
+                                                  v.cmdAceptar.PerformClick()
+                                              End Sub)
+        Assert.Equal({9, 3}, Bd().ConsultaBD_DataTable("SELECT Id_Cliente FROM Ventas_dia ORDER BY Id_Ticket").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+    End Sub
+
     <Fact>
     Sub AyudaVideoYSalir()
         Datos("Ventas_dia, VentasCabe, ccabec, facventa")
