@@ -254,7 +254,6 @@ Partial Public Class frmPrincipal
         For Each serie As Series In grafica.Series
             serie.ChartType = If(serie.ChartType = SeriesChartType.Line, SeriesChartType.Column, SeriesChartType.Line)
         Next
-        grafica.Invalidate()
     End Sub
 
     Private Sub ResizeDeliveryNotesPanel(sender As Object, e As EventArgs) Handles timerAlbaranes.Tick

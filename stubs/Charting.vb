@@ -24,10 +24,21 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class ChartNamedElement
         Public Property Name As String = ""
+        Friend Grafica As Chart
     End Class
 
     Public Class ChartNamedElementCollection(Of T As {ChartNamedElement, New})
         Inherits Collection(Of T)
+        Private ReadOnly grafica As Chart
+
+        Friend Sub New(grafica As Chart)
+            Me.grafica = grafica
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            item.Grafica = grafica
+            MyBase.InsertItem(index, item)
+        End Sub
 
         Public Overloads Function Add(name As String) As T
             Dim elemento As New T With {.Name = name}
@@ -110,13 +121,24 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits ChartNamedElement
         Public Property ChartArea As String = ""
         Public Property Legend As String = ""
-        Public Property ChartType As SeriesChartType
+        Private _chartType As SeriesChartType
         Public Property IsValueShownAsLabel As Boolean
         Public Property IsVisibleInLegend As Boolean = True
         Public Property LabelForeColor As Color = Color.Black
         Public Property XValueMember As String = ""
         Public Property YValueMembers As String = ""
         Public ReadOnly Property Points As New DataPointCollection
+
+        ''' <summary>The chart is drawn again with the new type.</summary>
+        Public Property ChartType As SeriesChartType
+            Get
+                Return _chartType
+            End Get
+            Set(value As SeriesChartType)
+                _chartType = value
+                Grafica?.Invalidate()
+            End Set
+        End Property
     End Class
 
     Public Class Chart
@@ -126,10 +148,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Private Shared ReadOnly colores As Color() = {Color.SeaGreen, Color.SteelBlue, Color.DarkOrange, Color.MediumPurple}
         Private _dataSource As Object
 
-        Public ReadOnly Property ChartAreas As New ChartNamedElementCollection(Of ChartArea)
-        Public ReadOnly Property Legends As New ChartNamedElementCollection(Of Legend)
-        Public ReadOnly Property Series As New ChartNamedElementCollection(Of Series)
-        Public ReadOnly Property Titles As New ChartNamedElementCollection(Of Title)
+        Public ReadOnly Property ChartAreas As New ChartNamedElementCollection(Of ChartArea)(Me)
+        Public ReadOnly Property Legends As New ChartNamedElementCollection(Of Legend)(Me)
+        Public ReadOnly Property Series As New ChartNamedElementCollection(Of Series)(Me)
+        Public ReadOnly Property Titles As New ChartNamedElementCollection(Of Title)(Me)
         Public ReadOnly Property BorderSkin As New BorderSkin
         Public Property Palette As ChartColorPalette
 
