@@ -95,7 +95,7 @@ Public Class PrincipalTests
     End Sub
 
     <Fact>
-    Sub AnualYMensualEsconden_ElSelectorYRedibujanPorPopulateStatisticsChart()
+    Sub AnualYMensualEscondenElSelectorYRedibujanPorPopulateStatisticsChart()
         Datos("Presupuestos, Albaranes, Facturas, GastosMensualesF",
               "INSERT INTO Presupuestos (Fecha) VALUES ('2025-01-01')", "INSERT INTO Albaranes (Fecha) VALUES ('2025-01-01')", "INSERT INTO Facturas (Fecha) VALUES ('2025-01-01')")
         Dim f As frmPrincipal = Abrir()
