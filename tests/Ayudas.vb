@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -22,8 +21,8 @@ Public MustInherit Class Pruebas
 End Class
 
 ''' <summary>
-''' What the tests share: the database named in their settings, the program's private members, the
-''' windows a step opens modally, and what the program hands to the desktop to open.
+''' What the tests share: the database named in their settings, the program's private members and
+''' the windows a step opens modally.
 ''' </summary>
 Module Ayudas
     Private _bd As ConexionBD.ConexionBD
@@ -97,25 +96,5 @@ Module Ayudas
             RemoveHandler Application.ThreadException, manejador
         End Try
         Return lista
-    End Function
-
-    ''' <summary>What paso handed to the desktop to open (xdg-open here is a script that writes it down).</summary>
-    Function Abierto(paso As Action) As String
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "estadisticas-xdg")
-        Dim registro As String = Path.Combine(carpeta, "abierto")
-        If Not Directory.Exists(carpeta) Then
-            Directory.CreateDirectory(carpeta)
-            File.WriteAllText(Path.Combine(carpeta, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & registro & "'" & vbLf)
-            Process.Start("chmod", "+x " & Path.Combine(carpeta, "xdg-open")).WaitForExit()
-            Environment.SetEnvironmentVariable("PATH", carpeta & ":" & Environment.GetEnvironmentVariable("PATH"))
-        End If
-        File.Delete(registro)
-        paso()
-        Dim limite As Date = Now.AddSeconds(10)
-        While Not File.Exists(registro) AndAlso Now < limite
-            Threading.Thread.Sleep(100)
-        End While
-        Threading.Thread.Sleep(100)
-        Return File.ReadAllText(registro).Trim()
     End Function
 End Module
