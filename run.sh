@@ -11,7 +11,11 @@ if [ ! -f "$PGDATA/PG_VERSION" ]; then
     [ "$(id -u)" = 0 ] && chown postgres "$PGDATA"
     as_postgres "initdb -D '$PGDATA' -A trust -U postgres >/dev/null"
 fi
-as_postgres "pg_ctl status -D '$PGDATA' >/dev/null" || as_postgres "pg_ctl -D '$PGDATA' -o '-p $PGPORT -k $PGDATA' -l '$PGDATA/log' -w start >/dev/null"
+if ! pg_isready -q; then
+    # Lock files left by a server that was killed would name a live process and stop the start.
+    rm -f "$PGDATA/postmaster.pid" "$PGDATA/.s.PGSQL.$PGPORT.lock"
+    as_postgres "pg_ctl -D '$PGDATA' -o '-p $PGPORT -k $PGDATA' -l '$PGDATA/log' -w start >/dev/null"
+fi
 database() {
     if ! psql -d postgres -Atc "SELECT 1 FROM pg_database WHERE datname = '$1'" | grep -q 1; then
         createdb "$1" && psql -q -d "$1" -v ON_ERROR_STOP=1 -f src/schema.sql
