@@ -100,9 +100,10 @@ Public Class frmEstadXProducto
 
     ''' <summary>
     ''' CheckedChanged fires both when optAnual gains the check and when it loses it, so this
-    ''' handler covers switching in either direction. Each switch refreshes at once.
+    ''' handler covers switching in either direction; a click on optMensual covers choosing it while
+    ''' neither option is checked, as after loading. Each switch refreshes at once.
     ''' </summary>
-    Private Sub optAnual_CheckedChanged(sender As Object, e As EventArgs) Handles optAnual.CheckedChanged
+    Private Sub optAnual_CheckedChanged(sender As Object, e As EventArgs) Handles optAnual.CheckedChanged, optMensual.Click
         If optAnual.Checked = True Then
             dtpFecha.Visible = False
             cbAnyo.Visible = True
@@ -312,6 +313,7 @@ Public Class frmEstadXProducto
         If f.ShowDialog() = DialogResult.OK Then
             Cargar_opcionesTemp()
         End If
+        f.Dispose()
     End Sub
     ''' <summary>
     ''' Builds the columns as 12 months or one per day, then adds four hidden columns: Coste,
@@ -520,7 +522,8 @@ Public Class frmEstadXProducto
     ''' report to load.
     ''' </summary>
     Private Sub cmdImprimir_Click(sender As Object, e As EventArgs) Handles cmdImprimir.Click
-        If optMensual.Checked = True Then
+        ' The report follows the grid's layout: days unless optAnual is checked (see Met_configGrid).
+        If optAnual.Checked = False Then
             ShowReport("Estadisticas/Reports/rptPRODUCTOMES.rdlc", TablaTyp_MesIvaSinIva())
         Else
             ShowReport("Estadisticas/Reports/rptPRODUCTOAÑO.rdlc", TablaTyp_AñoIvaSinIva())
@@ -537,6 +540,7 @@ Public Class frmEstadXProducto
         pasartabla.tabla = tab
         pasartabla.ReportViewer1.LocalReport.ReportEmbeddedResource = direccion
         Dim resultado As DialogResult = pasartabla.ShowDialog()
+        pasartabla.Dispose()
     End Sub
 
     Private Function TablaTyp_MesIvaSinIva() As List(Of DatosListados)
@@ -561,7 +565,7 @@ Public Class frmEstadXProducto
 
         For Each fila As DataGridViewRow In gridEstadisticas.Rows
 
-            If IsNothing(fila.Cells(gridEstadisticas.Columns("Coste").Index).Value) = 1 And fila.HeaderCell.Value.ToString.Trim = SinCtaClientePrevistoStr Then
+            If IsNothing(fila.Cells(gridEstadisticas.Columns("Coste").Index).Value) = False And fila.HeaderCell.Value.ToString.Trim <> SinCtaClientePrevistoStr Then
                 For Each cColum As DataGridViewColumn In gridEstadisticas.Columns
                     ' Skipping the four hidden columns leaves one record per day column.
                     If cColum.Name <> "Coste" And cColum.Name <> "Totalimpcoste" And cColum.Name <> "Producto" And cColum.Name <> "Cantidad" Then
@@ -611,7 +615,7 @@ Public Class frmEstadXProducto
         ' on.
         Dim linia As Integer = 30
         For Each fila As DataGridViewRow In gridEstadisticas.Rows
-            If IsNothing(fila.Cells(gridEstadisticas.Columns("Coste").Index).Value) = 1 And fila.HeaderCell.Value.ToString.Trim = SinCtaClientePrevistoStr Then
+            If IsNothing(fila.Cells(gridEstadisticas.Columns("Coste").Index).Value) = False And fila.HeaderCell.Value.ToString.Trim <> SinCtaClientePrevistoStr Then
                 For Each cColum As DataGridViewColumn In gridEstadisticas.Columns
                     If cColum.Name <> "Coste" And cColum.Name <> "Totalimpcoste" And cColum.Name <> "Producto" And cColum.Name <> "Cantidad" Then
                         ' Month columns occupy indexes 0 to 11, so Index + 1 is the month. Index 2
@@ -647,15 +651,15 @@ Public Class frmEstadXProducto
     'PAÑEL GRAFICAS-------------------------------------------------------------------------
 
     Private Sub cmdPorProductos_Click(sender As Object, e As EventArgs) Handles cmdPorProductos.Click
-        ' Rebuilds the grid first, so the visibility changes below apply to freshly built rows.
+        ' Rebuilds the grid first, so the visibility changes below apply to freshly built columns.
         Actualizar_Click()
-        Dim fila As DataGridViewRow
-        For Each fila In gridEstadisticas.Rows
-            If CType(fila.HeaderCell.Value.ToString.Trim, String) = "Coste" Then
+        Dim fila As DataGridViewColumn
+        For Each fila In gridEstadisticas.Columns
+            If fila.Name = "Coste" Then
                 fila.Visible = False
-            ElseIf CType(fila.HeaderCell.Value.ToString.Trim, String) = "Totalimpcoste" Then
+            ElseIf fila.Name = "Totalimpcoste" Then
                 fila.Visible = True
-            ElseIf CType(fila.HeaderCell.Value.ToString.Trim, String) = "Producto" Then
+            ElseIf fila.Name = "Producto" Then
                 fila.Visible = True
             End If
         Next

@@ -85,7 +85,7 @@ Partial Public Class frmPrincipal
 
         ElseIf CDbl(mes) > EmbeddedData.ReadDouble(10228) And esconsulta1 = (EmbeddedData.ReadInt32(10236) <> 0) Then
             tot = tot & EmbeddedStrings.ReadString(19189) & MonthName(CInt(mes), EmbeddedData.ReadInt32(10256) <> 0) & EmbeddedStrings.ReadString(19214) & desc
-            For i = EmbeddedData.ReadInt32(10268) To DateTime.DaysInMonth(Date.Now.Year, Date.Now.Month) Step EmbeddedData.ReadInt32(10364)
+            For i = EmbeddedData.ReadInt32(10268) To DateTime.DaysInMonth(CInt(desc), CInt(mes)) Step EmbeddedData.ReadInt32(10364)
                 sSql = EmbeddedStrings.ReadString(19233) & clave & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
                 If _dbConnection.idCliente > EmbeddedData.ReadInt32(10308) Then
@@ -99,11 +99,13 @@ Partial Public Class frmPrincipal
                     total += IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10316), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607)))
                     Dim devolucion As String = FormatNumber(IIf(IsDBNull(tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10320), tabla_cuantos.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10324), CType(EmbeddedData.ReadInt32(10328), TriState), CType(EmbeddedData.ReadInt32(10332), TriState), CType(EmbeddedData.ReadInt32(10336), TriState))
                     tabladatos.Rows.Add(Replace(devolucion, EmbeddedStrings.ReadString(8398), EmbeddedStrings.ReadString(8395), EmbeddedData.ReadInt32(10348), EmbeddedData.ReadInt32(10352), CType(EmbeddedData.ReadInt32(10356), CompareMethod)), i)
+                Else
+                    tabladatos.Rows.Add(0, i)
                 End If
             Next
             IsValueAsLabel = EmbeddedData.ReadInt32(10368) <> 0
             If _allowExport And (LCase(clave) = EmbeddedStrings.ReadString(6154)) Then
-                Dim ultimoDia As Integer = DateTime.DaysInMonth(Date.Now.Year, Date.Now.Month)
+                Dim ultimoDia As Integer = DateTime.DaysInMonth(CInt(desc), CInt(mes))
                 For i = EmbeddedData.ReadInt32(10380) To ultimoDia Step EmbeddedData.ReadInt32(10460)
                     sSql = EmbeddedStrings.ReadString(19233) & tabla & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
@@ -118,7 +120,7 @@ Partial Public Class frmPrincipal
                         total += IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10428), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607)))
                         Dim devolucionElb As String = FormatNumber(IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10432), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10436), CType(EmbeddedData.ReadInt32(10440), TriState), CType(EmbeddedData.ReadInt32(10444), TriState), CType(EmbeddedData.ReadInt32(10448), TriState))
                         Dim myRows() As DataRow = tabladatos.Select(EmbeddedStrings.ReadString(19178) & i & EmbeddedStrings.ReadString(13370))
-                        Dim Sum As Double = CDbl(myRows(EmbeddedData.ReadInt32(10452)).Item(EmbeddedStrings.ReadString(6607))) + CDbl(devolucionElb)
+                        Dim Sum As Double = CDbl(Replace(CStr(myRows(EmbeddedData.ReadInt32(10452)).Item(EmbeddedStrings.ReadString(6607))), EmbeddedStrings.ReadString(8395), EmbeddedStrings.ReadString(8398))) + CDbl(devolucionElb)
                         myRows(EmbeddedData.ReadInt32(10456)).Item(EmbeddedStrings.ReadString(6607)) = Sum
                     End If
                 Next
@@ -159,7 +161,7 @@ Partial Public Class frmPrincipal
                         total += IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10632), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607)))
                         Dim devolucionElb As String = FormatNumber(IIf(IsDBNull(tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10636), tabla_cuantosElab.Item(EmbeddedStrings.ReadString(6607))), EmbeddedData.ReadInt32(10640), CType(EmbeddedData.ReadInt32(10644), TriState), CType(EmbeddedData.ReadInt32(10648), TriState), CType(EmbeddedData.ReadInt32(10652), TriState))
                         Dim myRows() As DataRow = tabladatos.Select(EmbeddedStrings.ReadString(19178) & MonthName(i, EmbeddedData.ReadInt32(10656) <> 0) & EmbeddedStrings.ReadString(13370))
-                        Dim Sum As Double = CDbl(myRows(EmbeddedData.ReadInt32(10660)).Item(EmbeddedStrings.ReadString(6607))) + CDbl(devolucionElb)
+                        Dim Sum As Double = CDbl(Replace(CStr(myRows(EmbeddedData.ReadInt32(10660)).Item(EmbeddedStrings.ReadString(6607))), EmbeddedStrings.ReadString(8395), EmbeddedStrings.ReadString(8398))) + CDbl(devolucionElb)
 
                         myRows(EmbeddedData.ReadInt32(10664)).Item(EmbeddedStrings.ReadString(6607)) = Sum
                     Else

@@ -57,7 +57,7 @@ Partial Public Class frmPrincipal
             If (mes > ESTADO_INACTIVO And Desglose = ESTADO_INACTIVO) Then
                 Titulo = Titulo & " DE " & MonthName(mes, Etiquetas) & " DEL " & anio
 
-                Dim DiasDeMes As Integer = DateTime.DaysInMonth(DateTime.Now.Year, DateTime.Now.Month)
+                Dim DiasDeMes As Integer = DateTime.DaysInMonth(Val(anio), Val(mes))
                 For x = ESTADO_ACTIVO To DiasDeMes
                     sSql = "SELECT SUM(Total) AS total FROM Gastos WHERE YEAR(Fecha) = " & Val(anio) & " AND MONTH(Fecha) = " & Val(mes) & " AND DAY(Fecha) = " & x
                     If _dbConnection.idCliente > ID_CASA_MATRIZ Then

@@ -73,28 +73,12 @@ Partial Public Class frmPrincipal
                     total2aniosAtras2 = total2aniosAtras2 + 0
                 End If
             End If
-            'Ahora calculo los gastos
-            SQL = "SELECT sum(gastos) as total FROM gastos WHERE year(fecha)=" & Year(FechaActual2) & " and month(fecha)=" & Month(FechaActual2)
-            'AGREGAR CLIENTE Y TIENDA
-            If _dbConnection.idCliente > 0 Then
-                SQL = SQL & " and Cliente=" & _dbConnection.idCliente
-                If _dbConnection.tienda > 0 Then
-                    SQL = SQL & " and Tienda=" & _dbConnection.tienda
-                End If
-            End If
-
-            Dim RC2 As DataTableReader
-            RC2 = _dbConnection.ConsultaBD_DataTableReader(SQL)
-            If RC2.Read() Then
-                total2aniosAtras2 = total2aniosAtras2 + IIf(IsDBNull(RC2("total")), 0, RC2("total"))
-            Else
-                total2aniosAtras2 = total2aniosAtras2 + 0
-            End If
             total = total + total2aniosAtras2
             ' Only the charted value is rounded to two decimals. The running total keeps full
             ' precision.
             chartComparativa.Series(0).Points.AddXY(NombreMes, Math.Round(total2aniosAtras2, 2))
 
+            'Ahora calculo los gastos
             SQL = "SELECT sum(gastos) as total FROM gastos WHERE year(fecha)=" & Year(FechaActual2) & " and month(fecha)=" & Month(FechaActual2)
             'AGREGAR CLIENTE Y TIENDA
             If _dbConnection.idCliente > 0 Then

@@ -36,7 +36,7 @@ Partial Public Class frmVentasDia
             ' Empty text gives an empty filter, which shows every row again; "C01" gives "CardCode
             ' Like '*C01*'", a contains match.
             If texto.Length > 0 Then
-                Fv = campo & " Like '*" & texto & "*'"
+                Fv = campo & " Like '*" & System.Text.RegularExpressions.Regex.Replace(texto, "[\[\]*%]", "[$0]").Replace("'", "''") & "*'"
             End If
 
             _salesBindingSource.Filter = Fv

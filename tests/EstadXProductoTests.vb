@@ -50,6 +50,9 @@ Public Class EstadXProductoTests
     Sub CadaDocumentoYPeriodoLlenaLaRejilla()
         Productos()
         Dim f As frmEstadXProducto = Abrir()
+        ' On opening neither option is checked; choosing Mensual shows the date picker.
+        f.optMensual.PerformClick()
+        Assert.True(f.dtpFecha.Visible)
         f.cmdFactura.PerformClick()
         Assert.Equal(Color.Yellow, f.cmdFactura.BackColor)
         f.optAnual.Checked = True
@@ -80,6 +83,7 @@ Public Class EstadXProductoTests
         f.cmdPorProductos.PerformClick()
         Assert.Equal(15, f.gridEstadisticas.Rows.Count)
         Assert.Equal(60.0, Cifra(f, "TONER NEGRO", "Facturas", hoy.Day))
+        Assert.True(f.gridEstadisticas.Columns("Producto").Visible)
     End Sub
 
     <Fact>
@@ -117,16 +121,20 @@ Public Class EstadXProductoTests
     Sub ImprimirAbreElInformeConLasFilasQueElCodigoElige()
         Productos()
         Dim f As frmEstadXProducto = Abrir()
-        For Each caso In {(False, "Estadisticas/Reports/rptPRODUCTOAÑO.rdlc"), (True, "Estadisticas/Reports/rptPRODUCTOMES.rdlc")}
-            f.optMensual.Checked = caso.Item1
+        ' On opening neither option is checked and the grid holds the days: the monthly report.
+        For Each caso In {(Nothing, "Estadisticas/Reports/rptPRODUCTOMES.rdlc", Date.DaysInMonth(hoy.Year, hoy.Month)), (f.optAnual, "Estadisticas/Reports/rptPRODUCTOAÑO.rdlc", 12)}
+            caso.Item1?.PerformClick()
             Dim informe As Microsoft.Reporting.WinForms.LocalReport = Nothing
             Responder(Sub() f.cmdImprimir.PerformClick(), Sub(v As frmGrafico_Nube)
                                                               informe = v.ReportViewer1.LocalReport
                                                               v.Close()
                                                           End Sub)
             Assert.Equal(caso.Item2, informe.ReportEmbeddedResource)
-            ' The rows the code selects: those headed "Sin previsto" (or "Albaranes") that hold no cost.
-            Assert.Empty(informe.DataSources.Single().Value)
+            ' A record a period of each row with figures (four a product and the Cliente block).
+            Dim filas As List(Of DatosListados) = informe.DataSources.Single().Value
+            Assert.Equal(12 * caso.Item3, filas.Count)
+            Assert.Equal(60.0, filas.Single(Function(r) r.Texto1 = "TONER NEGRO" AndAlso r.Texto2 = "Facturas" AndAlso
+                                                If(caso.Item3 = 12, r.Fecha1 = New Date(hoy.Year, hoy.Month, 1), r.Numerico1 = hoy.Day)).Numerico3)
         Next
     End Sub
 

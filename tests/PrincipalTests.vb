@@ -54,8 +54,11 @@ Public Class PrincipalTests
         Assert.False(f.frSelGastos.Visible)
         Assert.Equal("GASTOS DE " & MonthName(1) & " DEL " & hoy.Year, f.Chartgastos.Titles(0).Text)
         Assert.Equal(14.5, Valores(f.Chartgastos, 0)(2))
-        Assert.Equal(Date.DaysInMonth(hoy.Year, hoy.Month), f.Chartgastos.Series(0).Points.Count)
+        Assert.Equal(31, f.Chartgastos.Series(0).Points.Count)
         Assert.Equal(FormatNumber(14.5, 0), f.lblTotalGast.Text)
+        ' A day a point of the chosen month, whatever the length of the current one.
+        f.cbMesGastos.SelectedIndex = 1
+        Assert.Equal(Date.DaysInMonth(hoy.Year, 2), Valores(f.Chartgastos, 0).Length)
 
         Llamar(f, "BindChartData", CStr(hoy.Year), "0", f.Chartgastos, False)
         Assert.Equal("GASTOS DEL " & hoy.Year, f.Chartgastos.Titles(0).Text)
@@ -87,10 +90,10 @@ Public Class PrincipalTests
         Dim facturas As Double() = Valores(f.chartComparativa, 0), gastos As Double() = Valores(f.chartComparativa, 1)
         Assert.Equal(12, facturas.Length)
         Assert.Equal(10.5, facturas(0))
-        Assert.Equal(Math.Round(121 * 1.05 + 150.5, 2), facturas(11))
+        Assert.Equal(Math.Round(121 * 1.05, 2), facturas(11))
         Assert.Equal(150.5, gastos(11))
         Assert.Equal(0, gastos(0))
-        Assert.Equal(FormatNumber(10.5 + 121 * 1.05 + 150.5, 0), f.lblTotalFacturas.Text)
+        Assert.Equal(FormatNumber(10.5 + 121 * 1.05, 0), f.lblTotalFacturas.Text)
         Assert.Equal(FormatNumber(150.5, 0), f.lblTotalGastos.Text)
     End Sub
 
