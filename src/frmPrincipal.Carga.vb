@@ -2,16 +2,16 @@ Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        _featureFlagOne = (Embedded.EmbeddedData.ReadInt32(16040) <> 0)
-        _featureFlagTwo = (Embedded.EmbeddedData.ReadInt32(16044) <> 0)
+        _expanding = (Embedded.EmbeddedData.ReadInt32(16040) <> 0)
+        _filtersLoaded = (Embedded.EmbeddedData.ReadInt32(16044) <> 0)
         codigo = Embedded.EmbeddedData.ReadInt32(16048)
-        _configLevel = Embedded.EmbeddedData.ReadInt32(16052)
+        _decimals = Embedded.EmbeddedData.ReadInt32(16052)
         _allowExport = (Embedded.EmbeddedData.ReadInt32(16056) <> 0)
         _allowPrint = (Embedded.EmbeddedData.ReadInt32(16060) <> 0)
         _captionText = Embedded.EmbeddedStrings.ReadString(24187)
-        _appTitle = Embedded.EmbeddedStrings.ReadString(7256)
-        _appName = Embedded.EmbeddedStrings.ReadString(24208)
-        _colorProfile = Embedded.EmbeddedStrings.ReadString(24229)
+        _empresa = Embedded.EmbeddedStrings.ReadString(7256)
+        _disco = Embedded.EmbeddedStrings.ReadString(24208)
+        _proc = Embedded.EmbeddedStrings.ReadString(24229)
         _dbConnection = ConexionBD.ConexionBD.AbrirConexion()
         'Todas las llamadas van abajo
         LoadForm()
@@ -19,7 +19,7 @@ Partial Public Class frmPrincipal
     Private Sub HandleFormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         _activeInstance = Embedded.PrincipalFormHolder.Value
     End Sub
-    Private Sub HandleAcceptClick(sender As Object, e As EventArgs) Handles cmdSalir.Click
+    Private Sub HandleExitClick(sender As Object, e As EventArgs) Handles cmdSalir.Click
         ' DialogResult is set before Close so a caller using ShowDialog receives it.
         DialogResult = CType(Embedded.EmbeddedData.ReadInt32(9868), System.Windows.Forms.DialogResult)
         codigo = Embedded.EmbeddedData.ReadInt32(9872)
@@ -35,10 +35,10 @@ Partial Public Class frmPrincipal
         End If
         ' These panel heights and positions are captured before filters and charts load, so they
         ' hold the layout as it was at load time.
-        _deliveryNoteTotal = frPresupuestos.Height
+        _panelHeight = frPresupuestos.Height
         _comparativaHeight = frComparativa.Height
-        _budgetTotal = frFacturas.Top
-        _expenseTotal = frGastos.Top
+        _invoicesTop = frFacturas.Top
+        _expensesTop = frGastos.Top
         _comparativaTop = frComparativa.Top
         LoadFilters()
         LoadCharts()
@@ -47,11 +47,11 @@ Partial Public Class frmPrincipal
         ' Both buttons occupy the same spot, so their visibility flags decide which one is seen.
         cmdYoutube.Location = cmdAyuda.Location
         ' These title checks run after the defaults above, so they override them.
-        If _appTitle = Embedded.EmbeddedStrings.ReadString(100) Then
+        If _empresa = Embedded.EmbeddedStrings.ReadString(100) Then
             cmdAyuda.Visible = (Embedded.EmbeddedData.ReadInt32(9892) <> 0)
             cmdYoutube.Visible = (Embedded.EmbeddedData.ReadInt32(9896) <> 0)
         End If
-        If _appTitle = Embedded.EmbeddedStrings.ReadString(268) Then
+        If _empresa = Embedded.EmbeddedStrings.ReadString(268) Then
             frAlbaranes.Visible = (Embedded.EmbeddedData.ReadInt32(9908) <> 0)
         End If
     End Sub
@@ -74,7 +74,7 @@ Partial Public Class frmPrincipal
         PopulateStatisticsChart(Embedded.EmbeddedStrings.ReadString(6154), CStr(Year(Now)), CStr(Month(Now)), chartFacturas, Embedded.EmbeddedData.ReadInt32(9920) <> 0)
         PopulateStatisticsChart(Embedded.EmbeddedStrings.ReadString(6113), CStr(Year(Now)), CStr(Month(Now)), chartPresupuestos, Embedded.EmbeddedData.ReadInt32(9924) <> 0)
         PopulateStatisticsChart(Embedded.EmbeddedStrings.ReadString(6027), CStr(Year(Now)), CStr(Month(Now)), chartAlbaranes, Embedded.EmbeddedData.ReadInt32(9928) <> 0)
-        BindChartData(CStr(Year(Now)), CStr(Month(Now)), Chartgastos, Embedded.EmbeddedData.ReadInt32(9932) <> 0)
+        PopulateExpenseChart(CStr(Year(Now)), CStr(Month(Now)), Chartgastos, Embedded.EmbeddedData.ReadInt32(9932) <> 0)
         ' The comparison chart is drawn last, after the four single charts.
         LoadComparisonChart()
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class frmPrincipal
 		' Keeps the SelectedIndexChanged handlers from drawing charts while the selectors are
 		' being filled. Setting a year's SelectedIndex below fires them, and the month combos are
 		' still empty then.
-		_featureFlagTwo = False
+		_filtersLoaded = False
 
 		cbAnyoPresupuesto.Items.Clear()
 		Dim dt As DataTableReader
@@ -87,10 +87,10 @@ Partial Public Class frmPrincipal
 		Next
 
 		' Charts are drawn only after every selector is filled.
-		_featureFlagTwo = True
+		_filtersLoaded = True
 	End Sub
 
-	Private Sub ToggleBudgetPanel(sender As Object, e As EventArgs) Handles cmdAnualPresupuesto.Click, cmdMensualPresupuesto.Click
+	Private Sub SelectBudgetPeriod(sender As Object, e As EventArgs) Handles cmdAnualPresupuesto.Click, cmdMensualPresupuesto.Click
 		' This collapses the selector panel only the first time. Later clicks leave the panel and
 		' the button sizes untouched.
 		If frSelPresupuestos.Visible = True Then
@@ -118,7 +118,7 @@ Partial Public Class frmPrincipal
 		End If
 	End Sub
 
-	Private Sub ToggleAlbaranPanel(sender As Object, e As EventArgs) Handles cmdAnualAlbaran.Click, cmdMensualAlbaran.Click
+	Private Sub SelectAlbaranPeriod(sender As Object, e As EventArgs) Handles cmdAnualAlbaran.Click, cmdMensualAlbaran.Click
 		If frSelAlbaranes.Visible = True Then
 			cmdMensualAlbaran.Width = 58
 			cmdAnualAlbaran.Width = 51
@@ -138,7 +138,7 @@ Partial Public Class frmPrincipal
 		End If
 	End Sub
 
-	Private Sub ToggleInvoicePanel(sender As Object, e As EventArgs) Handles cmdAnualFacturas.Click, cmdMensualFacturas.Click
+	Private Sub SelectInvoicePeriod(sender As Object, e As EventArgs) Handles cmdAnualFacturas.Click, cmdMensualFacturas.Click
 		If frSelFacturas.Visible = True Then
 			cmdMensualFacturas.Width = 58
 			cmdAnualFacturas.Width = 51
@@ -158,7 +158,7 @@ Partial Public Class frmPrincipal
 		End If
 	End Sub
 
-	Private Sub ToggleExpensePanel(sender As Object, e As EventArgs) Handles cmdAnualGastos.Click, cmdMensualGastos.Click
+	Private Sub SelectExpensePeriod(sender As Object, e As EventArgs) Handles cmdAnualGastos.Click, cmdMensualGastos.Click
 		If frSelGastos.Visible = True Then
 			cmdMensualGastos.Width = 58
 			cmdAnualGastos.Width = 51
@@ -180,7 +180,7 @@ Partial Public Class frmPrincipal
 
 	Private Sub ShowInvoiceChart(sender As Object, e As EventArgs) Handles cbAnyoFactura.SelectedIndexChanged,
 		cbMesFactura.SelectedIndexChanged
-		If _featureFlagTwo = True Then
+		If _filtersLoaded = True Then
 			' Text is empty only when the year list had no rows.
 			If cbAnyoFactura.Text.Length > 0 Then
 				' The month is sent as text. Index 0 becomes "1", and no selection (-1) becomes
@@ -194,7 +194,7 @@ Partial Public Class frmPrincipal
 
 	Private Sub ShowBudgetChart(sender As Object, e As EventArgs) Handles cbAnyoPresupuesto.SelectedIndexChanged,
 		cbMesPresupuesto.SelectedIndexChanged
-		If _featureFlagTwo = True Then
+		If _filtersLoaded = True Then
 			If cbAnyoPresupuesto.Text.Length > 0 Then
 				PopulateStatisticsChart("Presupuestos", cbAnyoPresupuesto.Text, CStr(cbMesPresupuesto.SelectedIndex + 1), chartPresupuestos, True)
 			Else
@@ -204,7 +204,7 @@ Partial Public Class frmPrincipal
 	End Sub
 
 	Private Sub ShowAlbaranChart(sender As Object, e As EventArgs) Handles cbAnyoAlbaran.SelectedIndexChanged, cbMesAlbaran.SelectedIndexChanged
-		If _featureFlagTwo = True Then
+		If _filtersLoaded = True Then
 			If cbAnyoAlbaran.Text.Length > 0 Then
 				PopulateStatisticsChart("Albaranes", cbAnyoAlbaran.Text, CStr(cbMesAlbaran.SelectedIndex + 1), chartAlbaranes, True)
 			Else

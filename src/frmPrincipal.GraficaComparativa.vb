@@ -16,20 +16,20 @@ Partial Public Class frmPrincipal
         chartComparativa.Series.Add("Gastos")
         ' Counts down from 23 to 12, giving twelve passes; the month offset below runs from -11 up
         ' to 0.
-        Dim total2aniosAtras As Integer = 23
+        Dim contadorMeses As Integer = 23
         Do
-            Dim total2aniosAtras2 As Double = 0
+            Dim totalMes As Double = 0
             ' Offset is 12 minus the counter, so the first pass is eleven months back and the last
             ' is the current month. The points are added oldest first.
-            Dim FechaActual2 As Date = DateAdd(DateInterval.Month, 12 - total2aniosAtras, Date.Now)
-            Dim NombreMes As String = MonthName(Month(FechaActual2))
+            Dim fechaMes As Date = DateAdd(DateInterval.Month, 12 - contadorMeses, Date.Now)
+            Dim NombreMes As String = MonthName(Month(fechaMes))
             Dim RC As DataTableReader
 
             ' The sales query runs only when printing is not allowed. Otherwise the month's sales
             ' stay at 0 before the later sums.
             If _allowPrint = False Then
                 'Facturas
-                SQL = "SELECT sum(precio*unidades) + sum(IVA) + ( sum(precio*unidades) + sum(IVA)) * 0.05 as Recargo FROM facturas_ventas WHERE year(fecha)=" & Year(FechaActual2) & " and month(fecha)=" & Month(FechaActual2)
+                SQL = "SELECT sum(precio*unidades) + sum(IVA) + ( sum(precio*unidades) + sum(IVA)) * 0.05 as Recargo FROM facturas_ventas WHERE year(fecha)=" & Year(fechaMes) & " and month(fecha)=" & Month(fechaMes)
                 'AGREGAR CLIENTE Y TIENDA
                 If _dbConnection.idCliente > 0 Then
                     ' The shop filter is only applied together with a client. A shop with no
@@ -43,13 +43,9 @@ Partial Public Class frmPrincipal
                 If RC.Read() Then
                     ' SUM over no rows gives NULL, which is read as 0. The query adds 5% to price
                     ' times units plus IVA: 100 + 21 becomes 127.05.
-                    total2aniosAtras2 = IIf(IsDBNull(RC("Recargo")), 0, RC("Recargo"))
+                    totalMes = IIf(IsDBNull(RC("Recargo")), 0, RC("Recargo"))
                 Else
-                    total2aniosAtras2 = 0
-                End If
-            Else
-                If _allowPrint = True Then
-
+                    totalMes = 0
                 End If
             End If
             ' Returns are added only when export is allowed and printing is not.
@@ -58,7 +54,7 @@ Partial Public Class frmPrincipal
                 ' value is 0%. Returns of 50 with code 1 add 60.5.
                 SQL = "select sum(unidades_devueltas*precio)+ " & _
     "(CASE WHEN fv.IVA_aplicado = 1 THEN (sum(unidades_devueltas*precio)* 21)/100 WHEN fv.IVA_aplicado = 2 THEN (sum(unidades_devueltas*precio)* 4)/100 WHEN fv.IVA_aplicado = 3 THEN (sum(unidades_devueltas*precio)* 10)/100 WHEN fv.IVA_aplicado = 4 THEN (sum(unidades_devueltas*precio)* 0)/100 ELSE 0 END) as suma " & _
-"from devoluciones d, facturas_ventas fv where id_factura = numero_factura and year(fv.fecha)=" & Year(FechaActual2) & " and month(fv.fecha)=" & Month(FechaActual2)
+"from devoluciones d, facturas_ventas fv where id_factura = numero_factura and year(fv.fecha)=" & Year(fechaMes) & " and month(fv.fecha)=" & Month(fechaMes)
                 If _dbConnection.idCliente > 0 Then
                     SQL = SQL & " and d.Cliente=" & _dbConnection.idCliente
                     If _dbConnection.tienda > 0 Then
@@ -68,18 +64,18 @@ Partial Public Class frmPrincipal
 
                 RC = _dbConnection.ConsultaBD_DataTableReader(SQL)
                 If RC.Read() Then
-                    total2aniosAtras2 = total2aniosAtras2 + IIf(IsDBNull(RC("suma")), 0, RC("suma"))
+                    totalMes = totalMes + IIf(IsDBNull(RC("suma")), 0, RC("suma"))
                 Else
-                    total2aniosAtras2 = total2aniosAtras2 + 0
+                    totalMes = totalMes + 0
                 End If
             End If
-            total = total + total2aniosAtras2
+            total = total + totalMes
             ' Only the charted value is rounded to two decimals. The running total keeps full
             ' precision.
-            chartComparativa.Series(0).Points.AddXY(NombreMes, Math.Round(total2aniosAtras2, 2))
+            chartComparativa.Series(0).Points.AddXY(NombreMes, Math.Round(totalMes, 2))
 
             'Ahora calculo los gastos
-            SQL = "SELECT sum(gastos) as total FROM gastos WHERE year(fecha)=" & Year(FechaActual2) & " and month(fecha)=" & Month(FechaActual2)
+            SQL = "SELECT sum(gastos) as total FROM gastos WHERE year(fecha)=" & Year(fechaMes) & " and month(fecha)=" & Month(fechaMes)
             'AGREGAR CLIENTE Y TIENDA
             If _dbConnection.idCliente > 0 Then
                 SQL = SQL & " and Cliente=" & _dbConnection.idCliente
@@ -100,8 +96,8 @@ Partial Public Class frmPrincipal
             End If
 
             ' The loop stops after the pass with the counter at 12, which is the current month.
-            total2aniosAtras = total2aniosAtras - 1
-        Loop While total2aniosAtras >= 12
+            contadorMeses = contadorMeses - 1
+        Loop While contadorMeses >= 12
         chartComparativa.Series(0).IsVisibleInLegend = True
         chartComparativa.Series(0).IsValueShownAsLabel = True
         chartComparativa.Series(1).IsValueShownAsLabel = True
@@ -123,9 +119,9 @@ Partial Public Class frmPrincipal
 
         chartComparativa.Titles.Clear()
 
-        ' The number of decimals shown comes from _configLevel.
-        lblTotalFacturas.Text = FormatNumber(total, _configLevel, TriState.True, TriState.False, TriState.True)
-        lblTotalGastos.Text = FormatNumber(totalGastos, _configLevel, TriState.True, TriState.False, TriState.True)
+        ' The number of decimals shown comes from _decimals.
+        lblTotalFacturas.Text = FormatNumber(total, _decimals, TriState.True, TriState.False, TriState.True)
+        lblTotalGastos.Text = FormatNumber(totalGastos, _decimals, TriState.True, TriState.False, TriState.True)
     End Sub
     Private Sub OpenTitleDocument(sender As Object, e As EventArgs) Handles cmdAyuda.Click
         Dim v As MsgBoxResult

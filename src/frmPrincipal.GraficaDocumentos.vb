@@ -195,6 +195,6 @@ Partial Public Class frmPrincipal
         grafica.Titles(EmbeddedData.ReadInt32(10784)).Text = tot
         grafica.BackColor = Color.White
 
-        lblTotal.Text = FormatNumber(total, _configLevel, CType(EmbeddedData.ReadInt32(10788), TriState), CType(EmbeddedData.ReadInt32(10792), TriState), CType(EmbeddedData.ReadInt32(10796), TriState))
+        lblTotal.Text = FormatNumber(total, _decimals, CType(EmbeddedData.ReadInt32(10788), TriState), CType(EmbeddedData.ReadInt32(10792), TriState), CType(EmbeddedData.ReadInt32(10796), TriState))
     End Sub
 End Class

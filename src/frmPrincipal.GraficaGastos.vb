@@ -2,7 +2,7 @@ Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
     'CARGAR GRAFICA DE GASTOS SIN TIENDA
-    Private Sub BindChartData(anio As String, mes As String, chartPrin As System.Windows.Forms.DataVisualization.Charting.Chart, Optional Desglose As Boolean = False)
+    Private Sub PopulateExpenseChart(anio As String, mes As String, chartPrin As System.Windows.Forms.DataVisualization.Charting.Chart, Optional Desglose As Boolean = False)
         Dim sSql As String = ""
         ' Accumulates the unformatted sums, so the total shown is not affected by the rounding of
         ' each point.
@@ -134,8 +134,8 @@ Partial Public Class frmPrincipal
 
         chartPrin.BackColor = Color.White
 
-        ' The total uses _configLevel decimals, which may differ from the precision of the chart
+        ' The total shows _decimals decimal places, which may differ from the precision of the chart
         ' points.
-        lblTotalGast.Text = FormatNumber(TOTAL, _configLevel)
+        lblTotalGast.Text = FormatNumber(TOTAL, _decimals)
     End Sub
 End Class

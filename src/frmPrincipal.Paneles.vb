@@ -8,13 +8,13 @@ Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
     Private Sub RefreshExpenseChart(sender As Object, e As EventArgs) Handles cbAnyoGasto.SelectedIndexChanged, cbMesGastos.SelectedIndexChanged
-        ' The filters only redraw once _featureFlagTwo is True, so selection changes made while it
+        ' The filters only redraw once _filtersLoaded is True, so selection changes made while it
         ' is False are ignored.
-        If _featureFlagTwo = True Then
+        If _filtersLoaded = True Then
             If cbAnyoGasto.Text.Length > 0 Then
                 ' SelectedIndex is zero-based, so +1 gives months 1 to 12. With no month selected,
                 ' -1 becomes 0.
-                BindChartData(cbAnyoGasto.Text, cbMesGastos.SelectedIndex + 1, Chartgastos, False)
+                PopulateExpenseChart(cbAnyoGasto.Text, cbMesGastos.SelectedIndex + 1, Chartgastos, False)
             Else
                 Dim Respuesta = MsgBox(MENSAJEGASTOSV1, MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2)
             End If
@@ -23,30 +23,30 @@ Partial Public Class frmPrincipal
 
 
     Private Sub BudgetChartClick(sender As Object, e As EventArgs) Handles cmdCambiaPresupuestos.Click
-        generarChartPresupuestos(chartPresupuestos)
+        cambiarTipoGrafica(chartPresupuestos)
 
     End Sub
 
     Private Sub DeliveryNoteChartClick(sender As Object, e As EventArgs) Handles cmdCambiaAlbaranes.Click
-        generarChartPresupuestos(chartAlbaranes)
+        cambiarTipoGrafica(chartAlbaranes)
     End Sub
 
     Private Sub InvoiceChartClick(sender As Object, e As EventArgs) Handles cmdCambiaFacturas.Click
-        generarChartPresupuestos(chartFacturas)
+        cambiarTipoGrafica(chartFacturas)
     End Sub
 
     Private Sub ComparisonChartClick(sender As Object, e As EventArgs) Handles cmdCambiaComparativa.Click
-        generarChartPresupuestos(chartComparativa)
+        cambiarTipoGrafica(chartComparativa)
     End Sub
 
-    Private Sub ToggleInvoicesPanel(sender As Object, e As EventArgs) Handles cmdAmpliarPresupuestos.Click
+    Private Sub ToggleBudgetsPanel(sender As Object, e As EventArgs) Handles cmdAmpliarPresupuestos.Click
         If frFacturas.Visible Then
-            _featureFlagOne = True
+            _expanding = True
             frFacturas.Visible = False
             frGastos.Visible = False
             frAlbaranes.Visible = False
         Else
-            _featureFlagOne = False
+            _expanding = False
             frFacturas.Visible = True
             frGastos.Visible = True
             frAlbaranes.Visible = True
@@ -60,11 +60,11 @@ Partial Public Class frmPrincipal
         ' Only invoices and expenses are hidden here. The budgets panel stays visible beside the
         ' growing delivery-notes panel.
         If frFacturas.Visible Then
-            _featureFlagOne = True
+            _expanding = True
             frFacturas.Visible = False
             frGastos.Visible = False
         Else
-            _featureFlagOne = False
+            _expanding = False
             frFacturas.Visible = True
             frGastos.Visible = True
         End If
@@ -72,24 +72,24 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub ResizeBudgetsPanel(sender As Object, e As EventArgs) Handles timerPresupuestos.Tick
-        If _featureFlagOne = True Then
+        If _expanding = True Then
             ' Grows 5 px per tick until its bottom passes the comparison panel, then clamps to
             ' meet it. With Top 10, Height 100 and comparison Top 300, height reaches 295 after 39
             ' ticks, then snaps to 290. The chart is not clamped.
             If frPresupuestos.Height + frPresupuestos.Top > frComparativa.Top Then
                 frPresupuestos.Height = frComparativa.Top - frPresupuestos.Top
                 timerPresupuestos.Enabled = False 'detenemos el timer
-                _featureFlagOne = False
+                _expanding = False
             Else
                 frPresupuestos.Height = frPresupuestos.Height + 5
                 chartPresupuestos.Height = chartPresupuestos.Height + 5
             End If
         Else
             ' Shrinks 5 px per tick until it drops below the resting height, then snaps to it.
-            If frPresupuestos.Height < _deliveryNoteTotal Then
-                frPresupuestos.Height = _deliveryNoteTotal
+            If frPresupuestos.Height < _panelHeight Then
+                frPresupuestos.Height = _panelHeight
                 timerPresupuestos.Enabled = False 'detenemos el timer
-                _featureFlagOne = True ' volvemos al estado inicial 
+                _expanding = True ' volvemos al estado inicial 
             Else
                 frPresupuestos.Height = frPresupuestos.Height - 5
                 chartPresupuestos.Height = chartPresupuestos.Height - 5
@@ -98,14 +98,14 @@ Partial Public Class frmPrincipal
     End Sub
 
 
-    Private Sub ToggleBudgetsPanel(sender As Object, e As EventArgs) Handles cmdAmpliarFacturas.Click
+    Private Sub ToggleInvoicesPanel(sender As Object, e As EventArgs) Handles cmdAmpliarFacturas.Click
         If frPresupuestos.Visible Then
-            _featureFlagOne = True
+            _expanding = True
             frPresupuestos.Visible = False
             frGastos.Visible = False
             frAlbaranes.Visible = False
         Else
-            _featureFlagOne = False
+            _expanding = False
             frPresupuestos.Visible = True
             frGastos.Visible = True
             frAlbaranes.Visible = True
@@ -117,7 +117,7 @@ Partial Public Class frmPrincipal
 
     Private Sub ResizeInvoicesPanel(sender As Object, e As EventArgs) Handles timerFacturas.Tick
 
-        If _featureFlagOne = True Then
+        If _expanding = True Then
             ' Top moves up and height grows by the same 5 px, so the bottom edge stays put while
             ' the panel climbs to the budgets panel's Top.
             If frFacturas.Top < frPresupuestos.Top Then
@@ -125,7 +125,7 @@ Partial Public Class frmPrincipal
                 frFacturas.Height = frComparativa.Top - frPresupuestos.Top
                 chartFacturas.Height = frFacturas.Height - 40
                 timerFacturas.Enabled = False
-                _featureFlagOne = False
+                _expanding = False
             Else
                 frFacturas.Top = frFacturas.Top - 5
                 frFacturas.Height = frFacturas.Height + 5
@@ -133,14 +133,14 @@ Partial Public Class frmPrincipal
             End If
         Else
 
-            If frFacturas.Height < _deliveryNoteTotal Then
-                frFacturas.Top = _budgetTotal
-                frFacturas.Height = _deliveryNoteTotal
+            If frFacturas.Height < _panelHeight Then
+                frFacturas.Top = _invoicesTop
+                frFacturas.Height = _panelHeight
                 ' Stretches the chart so it ends level with the bottom of the enlarge button.
                 chartFacturas.Height = cmdAmpliarFacturas.Top + cmdAmpliarFacturas.Height - chartFacturas.Top
                 timerFacturas.Enabled = False 'detenemos el timer
 
-                _featureFlagOne = True
+                _expanding = True
             Else
                 frFacturas.Top = frFacturas.Top + 5
                 frFacturas.Height = frFacturas.Height - 5
@@ -151,12 +151,12 @@ Partial Public Class frmPrincipal
 
     Private Sub ToggleExpensesPanel(sender As Object, e As EventArgs) Handles cmdAmpliarGastos.Click
         If frPresupuestos.Visible Then
-            _featureFlagOne = True
+            _expanding = True
             frPresupuestos.Visible = False
             frFacturas.Visible = False
             frAlbaranes.Visible = False
         Else
-            _featureFlagOne = False
+            _expanding = False
             frPresupuestos.Visible = True
             frFacturas.Visible = True
             frAlbaranes.Visible = True
@@ -166,12 +166,12 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub ResizeExpensesPanel(sender As Object, e As EventArgs) Handles timerGastos.Tick
-        If _featureFlagOne = True Then
+        If _expanding = True Then
             If frGastos.Top < frPresupuestos.Top Then
                 frGastos.Top = frPresupuestos.Top
                 frGastos.Height = frComparativa.Top - frPresupuestos.Top
                 timerGastos.Enabled = False 'detenemos el timer
-                _featureFlagOne = False
+                _expanding = False
             Else
                 frGastos.Top = frGastos.Top - 5
                 frGastos.Height = frGastos.Height + 5
@@ -180,11 +180,11 @@ Partial Public Class frmPrincipal
         Else
             ' This shrink ends on position, not height. Top moves down until it passes its resting
             ' value.
-            If frGastos.Top > _expenseTotal Then
-                frGastos.Top = _expenseTotal
-                frGastos.Height = _deliveryNoteTotal
+            If frGastos.Top > _expensesTop Then
+                frGastos.Top = _expensesTop
+                frGastos.Height = _panelHeight
                 timerGastos.Enabled = False 'detenemos el timer
-                _featureFlagOne = True ' volvemos al estado inicial 
+                _expanding = True ' volvemos al estado inicial 
             Else
                 frGastos.Top = frGastos.Top + 5
                 frGastos.Height = frGastos.Height - 5
@@ -194,17 +194,17 @@ Partial Public Class frmPrincipal
     End Sub
 
 
-    Private Sub ToggleAllPanels(sender As Object, e As EventArgs) Handles cmdAmpliarComparativa.Click
+    Private Sub ToggleComparisonPanel(sender As Object, e As EventArgs) Handles cmdAmpliarComparativa.Click
         ' Albaranes is not part of this check. It is only hidden or shown along with the other
         ' three.
         If frPresupuestos.Visible And frFacturas.Visible And frGastos.Visible Then
-            _featureFlagOne = True
+            _expanding = True
             frPresupuestos.Visible = False
             frFacturas.Visible = False
             frGastos.Visible = False
             frAlbaranes.Visible = False
         Else
-            _featureFlagOne = False
+            _expanding = False
             frPresupuestos.Visible = True
             frFacturas.Visible = True
             frGastos.Visible = True
@@ -214,13 +214,13 @@ Partial Public Class frmPrincipal
     End Sub
 
     Private Sub ResizeComparisonPanel(sender As Object, e As EventArgs) Handles tmrComparativa.Tick
-        If _featureFlagOne Then
+        If _expanding Then
             If frComparativa.Top < frPresupuestos.Top Then
                 frComparativa.Top = frPresupuestos.Top
                 ' The expanded height is the resting Top plus the resting height.
                 frComparativa.Height = _comparativaTop + _comparativaHeight
                 tmrComparativa.Enabled = False 'detenemos el timer
-                _featureFlagOne = False
+                _expanding = False
             Else
                 frComparativa.Top = frComparativa.Top - 5
                 frComparativa.Height = frComparativa.Height + 5
@@ -233,7 +233,7 @@ Partial Public Class frmPrincipal
                 frComparativa.Top = _comparativaTop
                 frComparativa.Height = _comparativaHeight
                 tmrComparativa.Enabled = False 'detenemos el timer
-                _featureFlagOne = True ' volvemos al estado inicial 
+                _expanding = True ' volvemos al estado inicial 
             Else
                 frComparativa.Top = frComparativa.Top + 5
                 frComparativa.Height = frComparativa.Height - 5
@@ -244,33 +244,33 @@ Partial Public Class frmPrincipal
 
 
     Private Sub ExpenseChartClick(sender As Object, e As EventArgs) Handles Button4.Click
-        generarChartPresupuestos(Chartgastos)
+        cambiarTipoGrafica(Chartgastos)
     End Sub
 
     ''' <summary>
     ''' Switches every series of the chart it is given between bars and lines.
     ''' </summary>
-    Private Sub generarChartPresupuestos(grafica As Chart)
+    Private Sub cambiarTipoGrafica(grafica As Chart)
         For Each serie As Series In grafica.Series
             serie.ChartType = If(serie.ChartType = SeriesChartType.Line, SeriesChartType.Column, SeriesChartType.Line)
         Next
     End Sub
 
     Private Sub ResizeDeliveryNotesPanel(sender As Object, e As EventArgs) Handles timerAlbaranes.Tick
-        If _featureFlagOne = True Then
+        If _expanding = True Then
             If frAlbaranes.Height + frAlbaranes.Top > frComparativa.Top Then
                 frAlbaranes.Height = frComparativa.Top - frAlbaranes.Top
                 timerAlbaranes.Enabled = False 'detenemos el timer
-                _featureFlagOne = False
+                _expanding = False
             Else
                 frAlbaranes.Height = frAlbaranes.Height + 5
                 chartAlbaranes.Height = chartAlbaranes.Height + 5
             End If
         Else
-            If frAlbaranes.Height < _deliveryNoteTotal Then
-                frAlbaranes.Height = _deliveryNoteTotal
+            If frAlbaranes.Height < _panelHeight Then
+                frAlbaranes.Height = _panelHeight
                 timerAlbaranes.Enabled = False 'detenemos el timer
-                _featureFlagOne = True ' volvemos al estado inicial 
+                _expanding = True ' volvemos al estado inicial 
             Else
                 frAlbaranes.Height = frAlbaranes.Height - 5
                 chartAlbaranes.Height = chartAlbaranes.Height - 5
@@ -312,21 +312,21 @@ Partial Public Class frmPrincipal
         cambio.CambiarTamaño(Me, Me.Width, Me.Height, Screen.PrimaryScreen.WorkingArea.Width, Screen.PrimaryScreen.WorkingArea.Height)
 
         ' Requires _dbConnection to be assigned before LoadForm runs.
-        Dim objColorear = New Redimensionar.Colorear(Me._dbConnection.conexion, _appName, _colorProfile)
+        Dim objColorear = New Redimensionar.Colorear(Me._dbConnection.conexion, _disco, _proc)
         objColorear.ColorearFormulario(Me)
         ' The first match wins, so the production server is checked before the test server. UCase
         ' and LCase make the match ignore case.
         If UCase(Me._dbConnection.conexion.ConnectionString).Contains(THE_SERVER) Then
-            _appTitle = THE_DISCO
+            _empresa = THE_DISCO
         ElseIf UCase(Me._dbConnection.conexion.ConnectionString).Contains(THE_SERVERPRUEBAS) Then
-            _appTitle = THE_DISCOPRUEBAS
+            _empresa = THE_DISCOPRUEBAS
         ElseIf LCase(Me._dbConnection.conexion.ConnectionString).Contains("postgresql") Or LCase(Me._dbConnection.conexion.ConnectionString).Contains("5432") Then
-            _appTitle = THE_DISCO
+            _empresa = THE_DISCO
             _captionText = PREDETERMINADO
             _allowPrint = True
 
         ElseIf UCase(Me._dbConnection.conexion.ConnectionString).Contains("PENSAMIENTO") Then
-            _appTitle = "Pensamiento"
+            _empresa = "Pensamiento"
 
         End If
     End Sub

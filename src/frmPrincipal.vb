@@ -11,24 +11,21 @@ Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
     Dim _dbConnection As ConexionBD.ConexionBD
-    ''' <summary>
-    ''' Single keeps about seven significant digits. A total of 1,234,567.89 is held as 1234567.875.
-    ''' </summary>
-    Dim _budgetTotal As Single
-    Dim _expenseTotal As Single
+    Dim _invoicesTop As Single
+    Dim _expensesTop As Single
     Dim _comparativaTop As Single
-    Dim _featureFlagOne As Boolean
-    Dim _deliveryNoteTotal As Single
+    Dim _expanding As Boolean
+    Dim _panelHeight As Single
     Dim _comparativaHeight As Single
-    Dim _featureFlagTwo As Boolean
+    Dim _filtersLoaded As Boolean
     Public codigo As Long
-    Dim _configLevel As Integer
+    Dim _decimals As Integer
     Dim _allowExport As Boolean
     Dim _allowPrint As Boolean
     Dim _captionText As String
-    Dim _appName As String
-    Dim _colorProfile As String
-    Dim _appTitle As String
+    Dim _disco As String
+    Dim _proc As String
+    Dim _empresa As String
 
     Private Shared _activeInstance As frmPrincipal
 
@@ -49,21 +46,21 @@ Partial Public Class frmPrincipal
     ''' </summary>
     Public Sub New(_bd As ConexionBD.ConexionBD, disco As String, proc As String)
         ' Each flag is true for any nonzero Int32 at its offset, not only for 1.
-        _featureFlagOne = Embedded.EmbeddedData.ReadInt32(&H3E90) <> 0
-        _featureFlagTwo = Embedded.EmbeddedData.ReadInt32(&H3E94) <> 0
+        _expanding = Embedded.EmbeddedData.ReadInt32(&H3E90) <> 0
+        _filtersLoaded = Embedded.EmbeddedData.ReadInt32(&H3E94) <> 0
         ' codigo is Public, so callers reading it after construction get this value. It is read as
         ' an Int32 and widened to Long, so it always stays within the Int32 range.
         codigo = Embedded.EmbeddedData.ReadInt32(&H3E98)
-        _configLevel = Embedded.EmbeddedData.ReadInt32(&H3E9C)
+        _decimals = Embedded.EmbeddedData.ReadInt32(&H3E9C)
         _allowExport = Embedded.EmbeddedData.ReadInt32(&H3EA0) <> 0
         _allowPrint = Embedded.EmbeddedData.ReadInt32(&H3EA4) <> 0
         _captionText = Embedded.EmbeddedStrings.ReadString(&H5E7B)
-        _appTitle = Embedded.EmbeddedStrings.ReadString(&H1C58)
+        _empresa = Embedded.EmbeddedStrings.ReadString(&H1C58)
 
-        ' _appName takes the disco argument and _colorProfile takes the proc argument exactly as
+        ' _disco takes the disco argument and _proc takes the proc argument exactly as
         ' passed. Neither is checked for Nothing or empty here.
-        _appName = disco
-        _colorProfile = proc
+        _disco = disco
+        _proc = proc
         ' The connection is stored without any check for Nothing, so a Nothing argument only shows
         ' up when the connection is first used.
         _dbConnection = _bd

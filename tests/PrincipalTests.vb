@@ -60,11 +60,11 @@ Public Class PrincipalTests
         f.cbMesGastos.SelectedIndex = 1
         Assert.Equal(Date.DaysInMonth(hoy.Year, 2), Valores(f.Chartgastos, 0).Length)
 
-        Llamar(f, "BindChartData", CStr(hoy.Year), "0", f.Chartgastos, False)
+        Llamar(f, "PopulateExpenseChart", CStr(hoy.Year), "0", f.Chartgastos, False)
         Assert.Equal("GASTOS DEL " & hoy.Year, f.Chartgastos.Titles(0).Text)
         Assert.Equal({14.5, 20.0}, Valores(f.Chartgastos, 0).Take(2))
 
-        Llamar(f, "BindChartData", CStr(hoy.Year), "0", f.Chartgastos, True)
+        Llamar(f, "PopulateExpenseChart", CStr(hoy.Year), "0", f.Chartgastos, True)
         Assert.Equal("GASTOS / GAS", f.Chartgastos.Titles(0).Text)
         Dim meses As Integer = (hoy.Year - hoy.AddMonths(-11).Year) * 12 + hoy.Month
         Assert.Equal(10.5, Valores(f.Chartgastos, 0)(12 - meses))
