@@ -29,7 +29,7 @@ Partial Public Class frmVentasDia
     Private Sub OnKindButtonClick(sender As Object, e As EventArgs) Handles cmdAlbaranes.Click, cmdFactura.Click, cmdPresupuesto.Click
         LimpiarBoties()
         sender.BackColor = Color.Yellow
-        _pendingText = sender.Text
+        _selectedKind = sender.Text
         LoadSalesGrid()
     End Sub
 

@@ -12,14 +12,14 @@ Partial Public Class frmVentasDia
         cmdTickets.BackColor = Color.Yellow
         ' The query is stored before LoadSalesGrid so that the grid loads the list for the button
         ' just clicked.
-        _pendingText = "select * from ""_AltasTickets"""
+        _selectedKind = "select * from ""_AltasTickets"""
         LoadSalesGrid()
     End Sub
 
     Private Sub OnSalesRecButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVentasRec.Click
         LimpiarBoties()
         cmdVentasRec.BackColor = Color.Yellow
-        _pendingText = "select * from ""OrdersReceived"""
+        _selectedKind = "select * from ""OrdersReceived"""
         LoadSalesGrid()
     End Sub
     ''' <summary>

@@ -39,17 +39,17 @@ Partial Public Class frmVentasDia
         If UCase(_connection.conexion.ConnectionString).Contains(Embedded.EmbeddedStrings.ReadString(59)) Then
             ' The checks run in order and the first match wins; if none matches, the kind keeps
             ' its previous value.
-            _connectionKind = Embedded.EmbeddedStrings.ReadString(100)
+            _empresa = Embedded.EmbeddedStrings.ReadString(100)
         ElseIf UCase(_connection.conexion.ConnectionString).Contains(Embedded.EmbeddedStrings.ReadString(129)) Then
-            _connectionKind = Embedded.EmbeddedStrings.ReadString(176)
+            _empresa = Embedded.EmbeddedStrings.ReadString(176)
         ElseIf LCase(_connection.conexion.ConnectionString).Contains(Embedded.EmbeddedStrings.ReadString(187)) Or LCase(_connection.conexion.ConnectionString).Contains(Embedded.EmbeddedStrings.ReadString(196)) Then
             ' Only this branch sets the VIP flag and the label, and it compares in lower case
             ' rather than upper case.
             _allowVipSelection = Embedded.EmbeddedData.ReadInt32(17452) <> 0
-            _connectionLabel = Embedded.EmbeddedStrings.ReadString(251)
-            _connectionKind = Embedded.EmbeddedStrings.ReadString(100)
+            _dateFormat = Embedded.EmbeddedStrings.ReadString(251)
+            _empresa = Embedded.EmbeddedStrings.ReadString(100)
         ElseIf UCase(_connection.conexion.ConnectionString).Contains(Embedded.EmbeddedStrings.ReadString(268)) Then
-            _connectionKind = Embedded.EmbeddedStrings.ReadString(268)
+            _empresa = Embedded.EmbeddedStrings.ReadString(268)
         End If
 
     End Sub

@@ -2,12 +2,12 @@ Partial Public Class frmVentasDia
     Inherits Form
 
     ''' <summary>
-    ''' Fills gridVentas for the kind named by _pendingText between dtpDesde and dtpHasta. Row
+    ''' Fills gridVentas for the kind named by _selectedKind between dtpDesde and dtpHasta. Row
     ''' cells are edited after binding, and LoadStatistics runs last so it sees those edits.
     ''' </summary>
     Private Sub LoadSalesGrid()
 
-        Dim colBlanco As String = "Ventas_dia"
+        Dim tabla As String = "Ventas_dia"
         gridVentas.Columns("Numero").HeaderText = "Trabajador"
         gridVentas.Columns("Id_Cliente").HeaderText = "Cliente"
 
@@ -16,23 +16,23 @@ Partial Public Class frmVentasDia
         frBuscarCodigo.Visible = False
 
         ' Any text not listed here keeps the Ventas_dia table and the default headers.
-        Select Case _pendingText
+        Select Case _selectedKind
             Case "Devoluciones"
-                colBlanco = "Devoluciones_dia"
+                tabla = "Devoluciones_dia"
                 If _allowVipSelection And _connection.idCliente = 0 Then
                     gridVentas.Columns("Total_Ventas_Varias").Visible = True
                     frBuscarCodigo.Visible = True
                 End If
             Case "Automaticas"
-                colBlanco = "Ventas_dia"
+                tabla = "Ventas_dia"
                 gridVentas.Columns("Total_Web").Visible = True
             Case "Servidos"
-                colBlanco = "Servidos_dia"
+                tabla = "Servidos_dia"
             Case "Abonos"
-                colBlanco = "Abonos_dia"
+                tabla = "Abonos_dia"
                 gridVentas.Columns("Total_Web").Visible = True
             Case "Breakeven"
-                colBlanco = "Breakeven_dia"
+                tabla = "Breakeven_dia"
                 gridVentas.Columns("Total_Web").Visible = True
                 gridVentas.Columns("Numero").HeaderText = "Programa"
                 gridVentas.Columns("Id_Cliente").HeaderText = "Categoria"
@@ -44,39 +44,39 @@ Partial Public Class frmVentasDia
         ' 0, which the check on that column below relies on. The other branch compares only
         ' the date part of Fecha, so whole days are included.
         If _allowVipSelection Then
-            sql = "SELECT " & colBlanco & ".Id_Ticket, " & colBlanco & ".Tienda, " & colBlanco & ".Empleado AS Trabajador, " _
-                & colBlanco & ".Id_Cliente AS Id_Cliente, " & colBlanco & ".Descripcion_Producto AS Producto, " & colBlanco & ".Motivo AS Motivo, " _
-                & colBlanco & ".Total AS Importe, " & IIf(_pendingText = "Devoluciones", "'D' AS Tipo, ", "'V' AS Tipo, ") _
-                & "C.nombre+' '+C.apellidos AS Nombre_Cliente, " & "ISNULL(" & colBlanco & ".Total_ventas_varias,0) AS Total_Ventas_Varias, " _
-                & "CONVERT(VARCHAR," & colBlanco & ".Total_Web) AS Total_Web, ISNULL(" & colBlanco & ".Firma_Audi,'') AS Firma_Audi" _
-                & " FROM " & colBlanco & " LEFT JOIN Clientes AS C" & " ON C.id_cliente=" & colBlanco & ".id_cliente WHERE Fecha BETWEEN '" _
-                & Format(Me.dtpDesde.Value, _connectionLabel) & "' AND '" & Format(Me.dtpHasta.Value, _connectionLabel) & "'"
+            sql = "SELECT " & tabla & ".Id_Ticket, " & tabla & ".Tienda, " & tabla & ".Empleado AS Trabajador, " _
+                & tabla & ".Id_Cliente AS Id_Cliente, " & tabla & ".Descripcion_Producto AS Producto, " & tabla & ".Motivo AS Motivo, " _
+                & tabla & ".Total AS Importe, " & IIf(_selectedKind = "Devoluciones", "'D' AS Tipo, ", "'V' AS Tipo, ") _
+                & "C.nombre+' '+C.apellidos AS Nombre_Cliente, " & "ISNULL(" & tabla & ".Total_ventas_varias,0) AS Total_Ventas_Varias, " _
+                & "CONVERT(VARCHAR," & tabla & ".Total_Web) AS Total_Web, ISNULL(" & tabla & ".Firma_Audi,'') AS Firma_Audi" _
+                & " FROM " & tabla & " LEFT JOIN Clientes AS C" & " ON C.id_cliente=" & tabla & ".id_cliente WHERE Fecha BETWEEN '" _
+                & Format(Me.dtpDesde.Value, _dateFormat) & "' AND '" & Format(Me.dtpHasta.Value, _dateFormat) & "'"
         Else
-            sql = "SELECT " & colBlanco & ".Id_Ticket AS Id_Ticket, " & colBlanco & ".Tienda AS Tienda, " & colBlanco & ".Empleado AS Trabajador, " _
-                & colBlanco & ".Id_Cliente AS Id_Cliente, " & colBlanco & ".Descripcion_Producto AS Producto, " & colBlanco & ".Motivo AS Motivo, " _
-                & colBlanco & ".Total AS Importe, CONVERT(VARCHAR," & colBlanco & ".Total_ventas_varias) AS Total_Ventas_Varias, CONVERT(VARCHAR," _
-                & colBlanco & ".Total_Web) AS Total_Web, ISNULL(" & colBlanco & ".Firma_Audi,'') AS Firma_Audi FROM " _
-                & colBlanco & " LEFT JOIN Clientes AS C ON C.id_cliente=" & colBlanco & ".id_cliente WHERE CONVERT(DATE, Fecha) BETWEEN '" _
-                & Format(Me.dtpDesde.Value, _connectionLabel) & "' AND '" & Format(Me.dtpHasta.Value, _connectionLabel) & "'"
+            sql = "SELECT " & tabla & ".Id_Ticket AS Id_Ticket, " & tabla & ".Tienda AS Tienda, " & tabla & ".Empleado AS Trabajador, " _
+                & tabla & ".Id_Cliente AS Id_Cliente, " & tabla & ".Descripcion_Producto AS Producto, " & tabla & ".Motivo AS Motivo, " _
+                & tabla & ".Total AS Importe, CONVERT(VARCHAR," & tabla & ".Total_ventas_varias) AS Total_Ventas_Varias, CONVERT(VARCHAR," _
+                & tabla & ".Total_Web) AS Total_Web, ISNULL(" & tabla & ".Firma_Audi,'') AS Firma_Audi FROM " _
+                & tabla & " LEFT JOIN Clientes AS C ON C.id_cliente=" & tabla & ".id_cliente WHERE CONVERT(DATE, Fecha) BETWEEN '" _
+                & Format(Me.dtpDesde.Value, _dateFormat) & "' AND '" & Format(Me.dtpHasta.Value, _dateFormat) & "'"
         End If
 
         If _allowVipSelection AndAlso _connection.idCliente = 0 Then
             ' Without a chosen customer, returns are kept only when they match a row in
             ' Clientes.
-            If _pendingText = "Devoluciones" Then sql &= " AND C.id_cliente IS NOT NULL"
+            If _selectedKind = "Devoluciones" Then sql &= " AND C.id_cliente IS NOT NULL"
         End If
 
         If _connection.idCliente > 0 Then
             ' The condition on C.id_cliente also drops rows that have no matching customer.
             ' The shop filter is applied only when a customer is chosen.
-            sql = sql & " AND " & colBlanco & ".Id_Cliente=" & _connection.idCliente & " AND C.id_cliente=" & _connection.idCliente
+            sql = sql & " AND " & tabla & ".Id_Cliente=" & _connection.idCliente & " AND C.id_cliente=" & _connection.idCliente
             If _connection.tienda > 0 Then
-                sql = sql & " AND " & colBlanco & ".Tienda=" & _connection.tienda & " AND C.tienda=" & _connection.tienda
+                sql = sql & " AND " & tabla & ".Tienda=" & _connection.tienda & " AND C.tienda=" & _connection.tienda
             End If
         End If
 
         ' Ordering by ticket makes the row numbers follow ticket order.
-        sql = sql & " ORDER BY " & colBlanco & ".Id_Ticket"
+        sql = sql & " ORDER BY " & tabla & ".Id_Ticket"
 
         Dim dsVentas As DataTable = _connection.ConsultaBD_DataTable(sql)
         gridVentas.DataSource = dsVentas
@@ -88,7 +88,7 @@ Partial Public Class frmVentasDia
             ' idDesglose.
             row.Cells("Numero").Value = linea
             row.Cells("Codigo_Busqueda").Value = GetClientSummary(row.Cells("Id_Ticket").Value)
-            If _pendingText = "Abonos" Then
+            If _selectedKind = "Abonos" Then
                 row.Cells("Producto").Value = "ABONO"
             Else
                 ' UCase makes the ABONO check case-insensitive.
@@ -96,7 +96,7 @@ Partial Public Class frmVentasDia
             End If
 
             If _allowVipSelection = True Then
-                If _pendingText = "Breakeven" Then
+                If _selectedKind = "Breakeven" Then
                     Dim idDesglose As Long = 0
                     Dim taza As String = DevolucionesTaza("Breakeven_dia", row.Cells("Id_Ticket").Value, idDesglose)
                     row.Cells("Producto").Value = taza
@@ -119,7 +119,7 @@ Partial Public Class frmVentasDia
 
             If _allowVipSelection AndAlso _connection.idCliente = 0 Then
 
-                If _pendingText = "Devoluciones" Then
+                If _selectedKind = "Devoluciones" Then
                     Dim ticket As Long = row.Cells("Id_Ticket").Value
                     If HasPendingOrders(ticket) Then row.Cells("Id_Ticket").Style.BackColor = Color.LightBlue
                     If HasPendingInvoices(ticket) Then row.Cells("Recogido").Value = True
@@ -129,7 +129,7 @@ Partial Public Class frmVentasDia
                         row.DefaultCellStyle.BackColor = Color.FromArgb(255, 243, 118)
                     End If
 
-                ElseIf _pendingText = "Automaticas" Then
+                ElseIf _selectedKind = "Automaticas" Then
                     Dim ticket As Long = row.Cells("Id_Ticket").Value
                     If HasOpenBalance(ticket) Then row.Cells("Id_Ticket").Style.BackColor = Color.LightBlue
                 End If

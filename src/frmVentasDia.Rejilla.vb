@@ -6,11 +6,11 @@ Partial Public Class frmVentasDia
     Private Function GetClientSummary(ByVal NumVenta As Long) As String
         Dim Cliente As String = ""
         Dim NomCampoNombreCompleto As String = EmbeddedStrings.ReadString(26341)
-        ' The name field depends on the mode in _pendingText, and any other mode keeps the
+        ' The name field depends on the mode in _selectedKind, and any other mode keeps the
         ' default.
-        If _pendingText = "VENTAS" Then
+        If _selectedKind = "VENTAS" Then
             NomCampoNombreCompleto = EmbeddedStrings.ReadString(34544)
-        ElseIf _pendingText = EmbeddedStrings.ReadString(6075) Then
+        ElseIf _selectedKind = EmbeddedStrings.ReadString(6075) Then
             NomCampoNombreCompleto = EmbeddedStrings.ReadString(13021)
         End If
 
@@ -39,8 +39,7 @@ Partial Public Class frmVentasDia
         ' The manual path is the startup folder plus the lowercased title with its colons removed
         ' and ".pdf" added.
         If System.IO.File.Exists(Application.StartupPath + EmbeddedStrings.ReadString(5266) + LCase(Replace(lblTitulo.Text, ":", "")) + ".pdf") = True Then
-            Dim pdfDoc As System.Diagnostics.Process
-            pdfDoc = System.Diagnostics.Process.Start(Application.StartupPath + EmbeddedStrings.ReadString(5266) + LCase(Replace(lblTitulo.Text, ":", "")) + ".pdf")
+            System.Diagnostics.Process.Start(Application.StartupPath + EmbeddedStrings.ReadString(5266) + LCase(Replace(lblTitulo.Text, ":", "")) + ".pdf")
         Else
             MsgBox(EmbeddedStrings.ReadString(5297) + LCase(Replace(lblTitulo.Text, ":", "")) + EmbeddedStrings.ReadString(5332) + Application.StartupPath + EmbeddedStrings.ReadString(5373), MsgBoxStyle.OkOnly, "Atención")
         End If
@@ -58,9 +57,9 @@ Partial Public Class frmVentasDia
 
         Dim RegistroNota As DataTableReader = _connection.ConsultaBD_DataTableReader(SqlNota)
         If RegistroNota.Read Then
-            ' A null total counts as 0, and if no row comes back _counter keeps its previous
+            ' A null total counts as 0, and if no row comes back _pendingCount keeps its previous
             ' value.
-            _counter = IIf(IsDBNull(RegistroNota.Item("TOTALCLIENTES")), 0, RegistroNota.Item("TOTALCLIENTES"))
+            _pendingCount = IIf(IsDBNull(RegistroNota.Item("TOTALCLIENTES")), 0, RegistroNota.Item("TOTALCLIENTES"))
         End If
         RegistroNota.Close()
     End Sub
@@ -68,9 +67,7 @@ Partial Public Class frmVentasDia
     Private Sub OnGridCellClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridVentas.CellClick
         If gridVentas.Rows.Count > 0 Then
             If e.RowIndex >= 0 Then
-                Dim iColClick As Integer = e.ColumnIndex
-
-                Select Case iColClick
+                Select Case e.ColumnIndex
                     Case gridVentas.Columns("Cliente").Index
                         If _cameFromClients Then
                             codClienteSeleccionado = gridVentas.Rows(e.RowIndex).Cells("codCliente").Value
@@ -81,9 +78,8 @@ Partial Public Class frmVentasDia
                         ' is not restricted to one customer (idCliente = 0).
                         If _allowVipSelection And _connection.idCliente = 0 Then
                             Dim frmSelCli As frmSelClientesVip = frmSelClientesVip.Instance(_connection, _utilities, _employeePermissions, gridVentas.Rows(e.RowIndex).Cells("Cliente").Value, gridVentas.Rows(e.RowIndex).Cells("NumVenta").Value, gridVentas.Rows(e.RowIndex).Cells("fecha").Value)
-                            ' ShowDialog returns a DialogResult, and only None is zero, so any
-                            ' close, including Cancel, reloads the grid and the totals.
-                            If frmSelCli.ShowDialog() > 0 Then
+                            ' Any close, including Cancel, reloads the grid and the totals.
+                            If frmSelCli.ShowDialog() <> DialogResult.None Then
                                 Call LoadSalesGrid()
                                 Call LoadStatistics()
                             End If
@@ -92,24 +88,15 @@ Partial Public Class frmVentasDia
                     Case gridVentas.Columns("Duplicado").Index
                         ' Only rows flagged as Duplicado open the conversion to an invoice.
                         If gridVentas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = True Then
-                            Dim Location = Panel3.Size
-                            ' This is the width of one side border, for example (816 - 800) / 2 =
-                            ' 8.
-                            Dim borde As Integer = (Me.Width - Me.ClientSize.Width) / 2
-                            ' This is the title bar height, for example 639 - 8 * 2 - 600 = 23.
-                            Dim AlturaBarraTitulo As Integer = Me.Height - borde * 2 - Me.ClientSize.Height
-                            Dim PosFrmFacturar As New System.Drawing.Point(borde, Me.Top + AlturaBarraTitulo + borde + Panel3.Top)
-
                             ' The last argument is True only in "VENTAS" mode.
-                            Dim frmPasarFactura As New Ventas.frPasarAFactura(_connection, _utilities, gridVentas.Rows(e.RowIndex).Cells("Cliente").Value, -1, gridVentas.Rows(e.RowIndex).Cells("CodVenta").Value, IIf(_pendingText = "VENTAS", True, False))
-                            ' A result of 1 is DialogResult.OK; any other result leaves the sale
-                            ' untouched.
-                            If frmPasarFactura.ShowDialog() = 1 Then
+                            Dim frmPasarFactura As New Ventas.frPasarAFactura(_connection, _utilities, gridVentas.Rows(e.RowIndex).Cells("Cliente").Value, -1, gridVentas.Rows(e.RowIndex).Cells("CodVenta").Value, _selectedKind = "VENTAS")
+                            ' Any result but OK leaves the sale untouched.
+                            If frmPasarFactura.ShowDialog() = DialogResult.OK Then
                                 Dim dtpFechaFactura = frmPasarFactura.dtpFechaFactura.Value
                                 Dim CodVenta As Long = gridVentas.Rows(e.RowIndex).Cells("NumVenta").Value
                                 ' A new number is taken before the conversion and passed to it.
                                 Dim NumVenta = Ventas.Principal.ObtenerNumVenta(_connection, EmbeddedStrings.ReadString(6098), EmbeddedData.ReadInt32(22020) <> 0)
-                                Dim blnCambiarColor As Boolean = Ventas.Principal.convertirPresupuesto_Factura(_connection, CodVenta, NumVenta, _pendingText, _employeePermissions, dtpFechaFactura)
+                                Dim blnCambiarColor As Boolean = Ventas.Principal.convertirPresupuesto_Factura(_connection, CodVenta, NumVenta, _selectedKind, _employeePermissions, dtpFechaFactura)
                                 ' The grid is reloaded only when the conversion reports a change.
                                 If blnCambiarColor Then
                                     Call LoadSalesGrid()

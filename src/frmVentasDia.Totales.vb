@@ -12,11 +12,11 @@ Partial Public Class frmVentasDia
     ''' selected total into lblTotal and binds the totals to the chart.
     ''' </summary>
     Private Sub LoadStatistics()
-        Dim totalAlbaranes As Double = 0D
-        Dim totalPresupuestos As Double = 0D
-        Dim totalFacturas As Double = 0D
-        Dim totalTickets As Double = 0D
-        Dim totalModificadas As Double = 0D
+        Dim totalAlbaranes As Double = 0
+        Dim totalPresupuestos As Double = 0
+        Dim totalFacturas As Double = 0
+        Dim totalTickets As Double = 0
+        Dim totalModificadas As Double = 0
         Dim strSQL As String = ""
         Dim fil As String = "C"
         Dim rs As DataTableReader
@@ -78,7 +78,7 @@ Partial Public Class frmVentasDia
         End If
 
         'Tickets
-        If _showSummary Then
+        If _showTickets Then
             strSQL = "select sum(total) as total from ventascabe where fecha >= '" & Format(dtpDesde.Value, "MM/dd/yyyy") & "' and fecha <= '" & Format(dtpHasta.Value, "MM/dd/yyyy") & "' and fila_id = '" & fil & "' and referencia like '998%'"
             If _connection.idCliente > 0 Then
                 strSQL = strSQL & " and Cliente_id = " & _connection.idCliente
@@ -127,9 +127,9 @@ Partial Public Class frmVentasDia
                 txtModificadas.Text = FormatNumber(totalModificadas, 2, TriState.True, TriState.True, TriState.True)
             End If
         End If
-        ' _pendingText must match one of these captions exactly; any other value leaves lblTotal
+        ' _selectedKind must match one of these captions exactly; any other value leaves lblTotal
         ' unchanged.
-        Select Case _pendingText
+        Select Case _selectedKind
             Case "Albaranes"
                 lblTotal.Text = txtAlbaranes.Text
             Case "Facturas"
@@ -144,7 +144,7 @@ Partial Public Class frmVentasDia
         'Diagrama
         Dim dt As New DataTable
         dt.Columns.Add("total")
-        Dim c As DataColumn = dt.Columns.Add("Categoria")
+        dt.Columns.Add("Categoria")
         Dim dr As DataRow = dt.Rows.Add()
         dr("Categoria") = "Albaranes"
         dr("total") = Math.Round(totalAlbaranes, 2)
@@ -162,7 +162,7 @@ Partial Public Class frmVentasDia
 
         ' Tickets are only charted when they were queried, so the chart shows four or five
         ' categories.
-        If _showSummary Then
+        If _showTickets Then
             dr = dt.Rows.Add()
             dr("Categoria") = "Tickets"
             dr("total") = Math.Round(totalTickets, 2)

@@ -7,7 +7,7 @@ Partial Public Class frmVentasDia
     ''' Like the other embedded reads below, this is evaluated once per form instance, before the
     ''' constructor body runs.
     ''' </summary>
-    Dim _connectionKind As String = Embedded.EmbeddedStrings.ReadString(7256)
+    Dim _empresa As String = Embedded.EmbeddedStrings.ReadString(7256)
     ''' <summary>
     ''' This initializer runs before either constructor body, and both constructors overwrite the
     ''' field, so the stored value never survives construction.
@@ -49,16 +49,16 @@ Partial Public Class frmVentasDia
     ''' Starting at an empty string rather than Nothing lets string operations on it run without a
     ''' null check.
     ''' </summary>
-    Dim _pendingText As String = ""
+    Dim _selectedKind As String = ""
     Dim _connection As ConexionBD.ConexionBD
     Private _employeePermissions As PermisosEmpleado.PermisosEmpleado
 
 #Region " Leer Ventas "   '----------------------------------------------------------------------------s
-    Dim _connectionLabel As String = Embedded.EmbeddedStrings.ReadString(7281)
+    Dim _dateFormat As String = Embedded.EmbeddedStrings.ReadString(7281)
     Dim _utilities As Utilidades.Utilidades1
 
-    Dim _counter As Integer = Embedded.EmbeddedData.ReadInt32(22168)
-    Dim _showSummary As Boolean = (Embedded.EmbeddedData.ReadInt32(22172) <> 0)
+    Dim _pendingCount As Integer = Embedded.EmbeddedData.ReadInt32(22168)
+    Dim _showTickets As Boolean = (Embedded.EmbeddedData.ReadInt32(22172) <> 0)
 
 #End Region
 
