@@ -4,7 +4,7 @@ Imports Estadisticas.frmGrafico_Nube
 Public Class frmEstadXProducto
     Dim empresa As String = frmPrincipal.arrayConfiguracion(7256)
 
-    Dim [redim] As Redimensionar.Colorear
+    Dim colorear As Redimensionar.Colorear
 
     ''' <summary>
     ''' Single shared instance. Instance creates the form on first use and otherwise only activates
@@ -31,7 +31,7 @@ Public Class frmEstadXProducto
 
     Dim URLyoutube As String
 
-    Dim tieneRectificativas As Boolean = IIf(Val(frmPrincipal.arrayConfiguracion(9304)) <> 0, True, False)
+    Dim tieneRectificativas As Boolean = Val(frmPrincipal.arrayConfiguracion(9304)) <> 0
 
 
     Public Sub New(_bd As ConexionBD.ConexionBD, _ut As Utilidades.Utilidades1, _empAcceso As PermisosEmpleado.PermisosEmpleado)
@@ -59,8 +59,8 @@ Public Class frmEstadXProducto
 
         ' Colorear reads bd.conexion, ut.disco_num and ut.proc, so both constructors must assign
         ' bd and ut before calling ColorearFormulario.
-        [redim] = New Redimensionar.Colorear(bd.conexion, ut.disco_num, ut.proc)
-        [redim].ColorearFormulario(Me)
+        colorear = New Redimensionar.Colorear(bd.conexion, ut.disco_num, ut.proc)
+        colorear.ColorearFormulario(Me)
 
         ' A connection string containing "NISU" overwrites empresa. That value later hides the
         ' help, YouTube and delivery-note buttons in Cargar_ConfiguracionImpresoras.
@@ -85,16 +85,9 @@ Public Class frmEstadXProducto
         ' The help file is StartupPath\ayuda_mopri\ plus the title in lower case with spaces
         ' removed, plus ".pdf". A title of "Ventas Mes" gives "ventasmes.pdf".
         If System.IO.File.Exists(Application.StartupPath & "\ayuda_mopri\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf") Then
-            Dim p As Process = Process.Start(Application.StartupPath & "\ayuda_mopri\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf")
+            Process.Start(Application.StartupPath & "\ayuda_mopri\" & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf")
         Else
-
-            Dim mensaje(4) As String
-            mensaje(0) = "No existe fichero de ayuda."
-            mensaje(1) = LCase(Replace(lblTitulo.Text, " ", ""))
-            mensaje(2) = ".pdf en la carpeta:"
-            mensaje(3) = Application.StartupPath
-            mensaje(4) = ""
-            MsgBox(String.Concat(mensaje), MsgBoxStyle.Exclamation, "No existe archivo")
+            MsgBox("No existe fichero de ayuda." & LCase(Replace(lblTitulo.Text, " ", "")) & ".pdf en la carpeta:" & Application.StartupPath, MsgBoxStyle.Exclamation, "No existe archivo")
         End If
     End Sub
 
@@ -116,17 +109,17 @@ Public Class frmEstadXProducto
     End Sub
     ''' <summary>
     ''' Order matters here. The year combo must be filled before any refresh, because the daily
-    ''' layout builds its date from cbAnyo.Text. Cargar_opcionesTemp must assign dt before
-    ''' Cargar_ConfiguracionImpresoras triggers the first refresh, because Actualizar_Click reads
+    ''' layout builds its date from cbAnyo.Text. Cargar_Productos must assign dt before
+    ''' Cargar_ConfiguracionImpresoras triggers the first refresh, because Actualizar reads
     ''' dt.Rows.Count.
     ''' </summary>
     Private Sub frmEstadXProducto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.BackColor = [redim].ObtenerColor_Barras
+        Me.BackColor = colorear.ObtenerColor_Barras
 
 
         CargarCombo_Años()
 
-        Cargar_opcionesTemp()
+        Cargar_Productos()
 
         Cargar_ConfiguracionImpresoras()
 
@@ -171,7 +164,7 @@ Public Class frmEstadXProducto
     ''' is hidden only after the refresh has run.
     ''' </summary>
     Private Sub cmdActualizarAño_Click(sender As Object, e As EventArgs) Handles cmdActualizarAño.Click
-        Actualizar_Click()
+        Actualizar()
         lblInfoActualizar.Visible = False
     End Sub
 
@@ -182,7 +175,7 @@ Public Class frmEstadXProducto
     Private Sub Cargar_ConfiguracionImpresoras()
 
         ' After this line neither option is checked. optAnual.CheckedChanged does not fire, the
-        ' grid takes the daily layout, and Actualizar_Click calls Met_MuestraInfoAnyo.
+        ' grid takes the daily layout, and Actualizar calls Met_MuestraInfoAnyo.
         optMensual.Checked = False
         dtpFecha.Visible = False
         cbAnyo.Visible = False
@@ -220,7 +213,7 @@ Public Class frmEstadXProducto
     Private Const DOC_PRESUPUESTO As String = "PRESUPUESTO"
     Dim TipoDoc As String
     ''' <summary>
-    ''' The grid rows come from dt, which Cargar_opcionesTemp loads. This handler records TipoDoc,
+    ''' The grid rows come from dt, which Cargar_Productos loads. This handler records TipoDoc,
     ''' highlights the button and redraws. TipoDoc is used in the text built by
     ''' ConstruirSumasDeDescripcion.
     ''' </summary>
@@ -253,12 +246,12 @@ Public Class frmEstadXProducto
     ''' With an empty dt the grid is left untouched. The rectifying-invoice flag is read again from
     ''' configuration after every refresh.
     ''' </summary>
-    Private Sub Actualizar_Click()
+    Private Sub Actualizar()
         If dt.Rows.Count > 0 Then
             Met_configGrid()
             If optMensual.Checked = True Then Met_MuestraInfoMes() Else Met_MuestraInfoAnyo()
         End If
-        tieneRectificativas = IIf(Val(frmPrincipal.arrayConfiguracion(9304)) <> 0, True, False)
+        tieneRectificativas = Val(frmPrincipal.arrayConfiguracion(9304)) <> 0
     End Sub
 
     ''' <summary>
@@ -266,7 +259,7 @@ Public Class frmEstadXProducto
     ''' DataTable.Merge with no primary key appends rows, so a product found in both sources gives
     ''' two rows in dt.
     ''' </summary>
-    Private Sub Cargar_opcionesTemp()
+    Private Sub Cargar_Productos()
 
         ' WHERE 1 = 1 lets the optional client and shop conditions be appended with AND. Deleted
         ' delivery notes are excluded only in the second query.
@@ -311,7 +304,7 @@ Public Class frmEstadXProducto
         ' The product list is reloaded only when the dialog returns OK.
         Dim f As New frmConfigListaProductos(bd, ut)
         If f.ShowDialog() = DialogResult.OK Then
-            Cargar_opcionesTemp()
+            Cargar_Productos()
         End If
         f.Dispose()
     End Sub
@@ -379,7 +372,7 @@ Public Class frmEstadXProducto
             produc = miRow.Item("Producto").ToString
             ' Names longer than 7 characters are cut to 7 plus "...". For example, "ABCDEFGHIJ"
             ' becomes "ABCDEFG...".
-            If produc.Length > 7 Then produc = produc.ToString.Substring(0, 7) & "..."
+            If produc.Length > 7 Then produc = produc.Substring(0, 7) & "..."
 
             ' AllowUserToAddRows is false, so Rows.Count - 1 is always the row just added and
             ' never a placeholder new row.
@@ -394,21 +387,21 @@ Public Class frmEstadXProducto
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Producto").Value = miRow("Producto")
 
 
-            Dim filaRect As Integer = gridEstadisticas.Rows.Add()
+            gridEstadisticas.Rows.Add()
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).HeaderCell.Value = "Rectificativas"
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("coste").Value = miRow("Costefact")
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Cantidad").Value = miRow("Cantidad")
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Producto").Value = miRow("Producto")
 
 
-            Dim filaTotal As Integer = gridEstadisticas.Rows.Add()
+            gridEstadisticas.Rows.Add()
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).HeaderCell.Value = "Total coste N"
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("coste").Value = miRow("Costefact")
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Cantidad").Value = miRow("Cantidad")
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Producto").Value = miRow("Producto")
 
 
-            Dim filaVentas As Integer = gridEstadisticas.Rows.Add()
+            gridEstadisticas.Rows.Add()
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).HeaderCell.Value = "Ventas emp"
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("coste").Value = miRow("Costefact")
             gridEstadisticas.Rows(gridEstadisticas.Rows.Count - 1).Cells("Cantidad").Value = miRow("Cantidad")
@@ -539,7 +532,7 @@ Public Class frmEstadXProducto
 
         pasartabla.tabla = tab
         pasartabla.ReportViewer1.LocalReport.ReportEmbeddedResource = direccion
-        Dim resultado As DialogResult = pasartabla.ShowDialog()
+        pasartabla.ShowDialog()
         pasartabla.Dispose()
     End Sub
 
@@ -652,18 +645,18 @@ Public Class frmEstadXProducto
 
     Private Sub cmdPorProductos_Click(sender As Object, e As EventArgs) Handles cmdPorProductos.Click
         ' Rebuilds the grid first, so the visibility changes below apply to freshly built columns.
-        Actualizar_Click()
-        Dim fila As DataGridViewColumn
-        For Each fila In gridEstadisticas.Columns
-            If fila.Name = "Coste" Then
-                fila.Visible = False
-            ElseIf fila.Name = "Totalimpcoste" Then
-                fila.Visible = True
-            ElseIf fila.Name = "Producto" Then
-                fila.Visible = True
+        Actualizar()
+        Dim columna As DataGridViewColumn
+        For Each columna In gridEstadisticas.Columns
+            If columna.Name = "Coste" Then
+                columna.Visible = False
+            ElseIf columna.Name = "Totalimpcoste" Then
+                columna.Visible = True
+            ElseIf columna.Name = "Producto" Then
+                columna.Visible = True
             End If
         Next
 
-        tieneRectificativas = IIf(Val(frmPrincipal.arrayConfiguracion(9304)) <> 0, True, False)
+        tieneRectificativas = Val(frmPrincipal.arrayConfiguracion(9304)) <> 0
     End Sub
 End Class
