@@ -47,13 +47,13 @@ Partial Public Class fmVentasAnuales
     End Sub
 
     Private Sub cmdActualizarAño_Click(sender As Object, e As EventArgs) Handles cmdActualizarAño.Click
-        _selectedFilter = Nothing
+        _selectedMonth = Nothing
         CargarGrids(gridFacturas, gridPresupuestos, gridAlbaranes)
         lblInfoActualizar.Visible = False
     End Sub
 
     Private Sub cmdActualizarMensual_Click(sender As Object, e As EventArgs) Handles cmdActualizarMensual.Click
-        _selectedFilter = CStr(cbMeses.SelectedIndex + 1)
+        _selectedMonth = CStr(cbMeses.SelectedIndex + 1)
         CargarGrids(gridFacturasMes, gridPresupuestosMes, gridAlbaranesMes)
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class fmVentasAnuales
 
     ''' <summary>
     ''' One row: the totals of _selectedDocumentType per month of the year of cbAnyo (only the month
-    ''' _selectedFilter when it is set), and their sum in the last column.
+    ''' _selectedMonth when it is set), and their sum in the last column.
     ''' </summary>
     Private Sub CargarGrid(grid As DataGridView)
         Dim tabla As String = "Presupuestos"
@@ -76,7 +76,7 @@ Partial Public Class fmVentasAnuales
         If _selectedDocumentType = DocAlbaranCode Then tabla = "Albaranes"
         Dim totales As DataTable = _conexion.ConsultaBD_DataTable("SELECT MONTH(Fecha) AS mes, SUM(Total) AS total FROM " & tabla &
             " WHERE YEAR(Fecha) = @p0 AND (@p1 = 0 OR MONTH(Fecha) = @p1) AND (@p2 = 0 OR IdCliente = @p2) AND (@p2 = 0 OR @p3 = 0 OR IdTienda = @p3) GROUP BY MONTH(Fecha)",
-            CInt(Val(cbAnyo.Text)), CInt(Val(_selectedFilter)), _conexion.idCliente, _conexion.tienda)
+            CInt(Val(cbAnyo.Text)), CInt(Val(_selectedMonth)), _conexion.idCliente, _conexion.tienda)
         grid.Rows.Clear()
         Dim fila As DataGridViewRow = grid.Rows(grid.Rows.Add())
         Dim suma As Double = 0

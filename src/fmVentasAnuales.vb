@@ -89,7 +89,7 @@ Partial Public Class fmVentasAnuales
     ''' Like the document type above, this starts as Nothing rather than an empty string, and reads
     ''' must allow for that.
     ''' </summary>
-    Private _selectedFilter As String
+    Private _selectedMonth As String
 
     ''' <summary>
     ''' As Const values, these codes are fixed at compile time and shared by every instance. The

@@ -110,7 +110,7 @@ Public Class frmMenu
     ''' Runs on FormClosing, not on disposal: clearing the shared instance makes the next Instance
     ''' call build a new menu instead of reusing a closed form.
     ''' </summary>
-    Private Sub Dispose(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         _Instance = Nothing
     End Sub
 End Class
