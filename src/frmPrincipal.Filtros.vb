@@ -187,7 +187,7 @@ Partial Public Class frmPrincipal
 				' "0".
 				PopulateStatisticsChart("Facturas", cbAnyoFactura.Text, CStr(cbMesFactura.SelectedIndex + 1), chartFacturas, False)
 			Else
-				Dim m As MsgBoxResult = MsgBox("No hay datos suficientes para mostrar estadísticas.", vbOKOnly + vbExclamation)
+				MsgBox("No hay datos suficientes para mostrar estadísticas.", vbOKOnly + vbExclamation)
 			End If
 		End If
 	End Sub
@@ -198,7 +198,7 @@ Partial Public Class frmPrincipal
 			If cbAnyoPresupuesto.Text.Length > 0 Then
 				PopulateStatisticsChart("Presupuestos", cbAnyoPresupuesto.Text, CStr(cbMesPresupuesto.SelectedIndex + 1), chartPresupuestos, True)
 			Else
-				Dim m As MsgBoxResult = MsgBox("No hay datos suficientes para mostrar estadísticas.", vbOKOnly + vbExclamation)
+				MsgBox("No hay datos suficientes para mostrar estadísticas.", vbOKOnly + vbExclamation)
 			End If
 		End If
 	End Sub

@@ -65,8 +65,6 @@ Partial Public Class frmPrincipal
                 RC = _dbConnection.ConsultaBD_DataTableReader(SQL)
                 If RC.Read() Then
                     totalMes = totalMes + IIf(IsDBNull(RC("suma")), 0, RC("suma"))
-                Else
-                    totalMes = totalMes + 0
                 End If
             End If
             total = total + totalMes
@@ -124,13 +122,12 @@ Partial Public Class frmPrincipal
         lblTotalGastos.Text = FormatNumber(totalGastos, _decimals, TriState.True, TriState.False, TriState.True)
     End Sub
     Private Sub OpenTitleDocument(sender As Object, e As EventArgs) Handles cmdAyuda.Click
-        Dim v As MsgBoxResult
         ' The help file name is the title in lower case with spaces as underscores, so "Ventas
         ' Mes" opens ayuda\ventas_mes.htm.
         If File.Exists(Application.StartupPath & "\ayuda\" & LCase(Replace(Me.lblTitulo.Text, " ", "_")) & ".htm") Then
             Process.Start(Application.StartupPath & "\ayuda\" & LCase(Replace(Me.lblTitulo.Text, " ", "_")) & ".htm")
         Else
-            v = MsgBox("No se encuentra el archivo de codigo fuente de la ayuda:" & vbNewLine & LCase(Replace(Me.lblTitulo.Text, " ", "_")) & ".htm en " & Application.StartupPath & "\ayuda\" & vbNewLine, MsgBoxStyle.Exclamation, "Ayuda")
+            MsgBox("No se encuentra el archivo de codigo fuente de la ayuda:" & vbNewLine & LCase(Replace(Me.lblTitulo.Text, " ", "_")) & ".htm en " & Application.StartupPath & "\ayuda\" & vbNewLine, MsgBoxStyle.Exclamation, "Ayuda")
         End If
     End Sub
 End Class

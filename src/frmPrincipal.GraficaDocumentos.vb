@@ -31,7 +31,7 @@ Partial Public Class frmPrincipal
 
         Dim tabladatos As New DataTable
         tabladatos.Columns.Add(EmbeddedStrings.ReadString(6607))
-        Dim NuevaColumna As DataColumn = tabladatos.Columns.Add(EmbeddedStrings.ReadString(19007))
+        tabladatos.Columns.Add(EmbeddedStrings.ReadString(19007))
         If esconsulta1 Then
             tot &= EmbeddedStrings.ReadString(19010)
 
@@ -77,7 +77,6 @@ Partial Public Class frmPrincipal
                         Dim Sum As Double = CDbl(Replace(CStr(myRows(EmbeddedData.ReadInt32(10188)).Item(EmbeddedStrings.ReadString(6607))), EmbeddedStrings.ReadString(8395), EmbeddedStrings.ReadString(8398), EmbeddedData.ReadInt32(10192), EmbeddedData.ReadInt32(10196), CType(EmbeddedData.ReadInt32(10200), CompareMethod))) + CDbl(Replace(devolucion, EmbeddedStrings.ReadString(8395), EmbeddedStrings.ReadString(8398), EmbeddedData.ReadInt32(10204), EmbeddedData.ReadInt32(10208), CType(EmbeddedData.ReadInt32(10212), CompareMethod)))
                         Dim valor As String = Sum.ToString
                         myRows(EmbeddedData.ReadInt32(10216)).Item(EmbeddedStrings.ReadString(6607)) = valor.Replace(EmbeddedStrings.ReadString(8398), EmbeddedStrings.ReadString(8395))
-                    Else
                     End If
 
                 Next
@@ -164,7 +163,6 @@ Partial Public Class frmPrincipal
                         Dim Sum As Double = CDbl(Replace(CStr(myRows(EmbeddedData.ReadInt32(10660)).Item(EmbeddedStrings.ReadString(6607))), EmbeddedStrings.ReadString(8395), EmbeddedStrings.ReadString(8398))) + CDbl(devolucionElb)
 
                         myRows(EmbeddedData.ReadInt32(10664)).Item(EmbeddedStrings.ReadString(6607)) = Sum
-                    Else
                     End If
                 Next
             End If

@@ -12,9 +12,8 @@ Partial Public Class frmPrincipal
         Dim Etiquetas As Boolean = TIENDA = EMP_ZENRIBEX
         Dim Titulo As String = "GASTOS"
 
-        Dim DataSource As DataTable
-        DataSource = New DataTable
-        Dim colData As DataColumn = DataSource.Columns.Add("total")
+        Dim DataSource As New DataTable
+        DataSource.Columns.Add("total")
         DataSource.Columns.Add("Mes")
 
         'Si es gasto en GAS

@@ -16,7 +16,7 @@ Partial Public Class frmPrincipal
                 ' -1 becomes 0.
                 PopulateExpenseChart(cbAnyoGasto.Text, cbMesGastos.SelectedIndex + 1, Chartgastos, False)
             Else
-                Dim Respuesta = MsgBox(MENSAJEGASTOSV1, MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2)
+                MsgBox(MENSAJEGASTOSV1, MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2)
             End If
         End If
     End Sub
@@ -281,9 +281,8 @@ Partial Public Class frmPrincipal
 
 
     Private Sub OpenExternalLink(sender As Object, e As EventArgs) Handles cmdYoutube.Click
-        Dim miProceso As Process
         ' Process.Start hands the address to the shell, which opens the default browser.
-        miProceso = Process.Start("https://videos.example/canal")
+        Process.Start("https://videos.example/canal")
     End Sub
 
 
