@@ -121,7 +121,7 @@ Partial Public Class frmPrincipal
         lblTotalFacturas.Text = FormatNumber(total, _decimals, TriState.True, TriState.False, TriState.True)
         lblTotalGastos.Text = FormatNumber(totalGastos, _decimals, TriState.True, TriState.False, TriState.True)
     End Sub
-    Private Sub OpenTitleDocument(sender As Object, e As EventArgs) Handles cmdAyuda.Click
+    Private Sub cmdAyuda_Click(sender As Object, e As EventArgs) Handles cmdAyuda.Click
         ' The help file name is the title in lower case with spaces as underscores, so "Ventas
         ' Mes" opens ayuda\ventas_mes.htm.
         If File.Exists(Application.StartupPath & "\ayuda\" & LCase(Replace(Me.lblTitulo.Text, " ", "_")) & ".htm") Then

@@ -7,7 +7,7 @@ Imports Embedded
 Partial Public Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
-    Private Sub PopulateStatisticsChart(clave As String, desc As String, mes As String, grafica As Chart, Optional esconsulta1 As Boolean = False)
+    Private Sub PopulateStatisticsChart(clave As String, anio As String, mes As String, grafica As Chart, Optional esconsulta1 As Boolean = False)
         Dim sSql As String = ""
         Dim total As Double = EmbeddedData.ReadDouble(9936)
         Dim lblTotal As Label = lblTotalFact
@@ -83,9 +83,9 @@ Partial Public Class frmPrincipal
             End If
 
         ElseIf CDbl(mes) > EmbeddedData.ReadDouble(10228) And esconsulta1 = (EmbeddedData.ReadInt32(10236) <> 0) Then
-            tot = tot & EmbeddedStrings.ReadString(19189) & MonthName(CInt(mes), EmbeddedData.ReadInt32(10256) <> 0) & EmbeddedStrings.ReadString(19214) & desc
-            For i = EmbeddedData.ReadInt32(10268) To DateTime.DaysInMonth(CInt(desc), CInt(mes)) Step EmbeddedData.ReadInt32(10364)
-                sSql = EmbeddedStrings.ReadString(19233) & clave & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
+            tot = tot & EmbeddedStrings.ReadString(19189) & MonthName(CInt(mes), EmbeddedData.ReadInt32(10256) <> 0) & EmbeddedStrings.ReadString(19214) & anio
+            For i = EmbeddedData.ReadInt32(10268) To DateTime.DaysInMonth(CInt(anio), CInt(mes)) Step EmbeddedData.ReadInt32(10364)
+                sSql = EmbeddedStrings.ReadString(19233) & clave & EmbeddedStrings.ReadString(19338) & anio & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
                 If _dbConnection.idCliente > EmbeddedData.ReadInt32(10308) Then
                     sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
@@ -104,9 +104,9 @@ Partial Public Class frmPrincipal
             Next
             IsValueAsLabel = EmbeddedData.ReadInt32(10368) <> 0
             If _allowExport And (LCase(clave) = EmbeddedStrings.ReadString(6154)) Then
-                Dim ultimoDia As Integer = DateTime.DaysInMonth(CInt(desc), CInt(mes))
+                Dim ultimoDia As Integer = DateTime.DaysInMonth(CInt(anio), CInt(mes))
                 For i = EmbeddedData.ReadInt32(10380) To ultimoDia Step EmbeddedData.ReadInt32(10460)
-                    sSql = EmbeddedStrings.ReadString(19233) & tabla & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
+                    sSql = EmbeddedStrings.ReadString(19233) & tabla & EmbeddedStrings.ReadString(19338) & anio & EmbeddedStrings.ReadString(19377) & mes & EmbeddedStrings.ReadString(19422) & i
 
                     If _dbConnection.idCliente > EmbeddedData.ReadInt32(10420) Then
                         sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
@@ -126,10 +126,10 @@ Partial Public Class frmPrincipal
 
             End If
         Else
-            tot = tot & EmbeddedStrings.ReadString(19214) & desc
+            tot = tot & EmbeddedStrings.ReadString(19214) & anio
 
             For i = EmbeddedData.ReadInt32(10464) To EmbeddedData.ReadInt32(10580) Step EmbeddedData.ReadInt32(10576)
-                sSql = EmbeddedStrings.ReadString(19062) & clave & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & i
+                sSql = EmbeddedStrings.ReadString(19062) & clave & EmbeddedStrings.ReadString(19338) & anio & EmbeddedStrings.ReadString(19377) & i
                 If _dbConnection.idCliente > EmbeddedData.ReadInt32(10496) Then
                     sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
                     If _dbConnection.tienda > EmbeddedData.ReadInt32(10500) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda
@@ -149,7 +149,7 @@ Partial Public Class frmPrincipal
             If _allowExport And (LCase(clave) = EmbeddedStrings.ReadString(6154)) Then
 
                 For i = EmbeddedData.ReadInt32(10592) To EmbeddedData.ReadInt32(10672) Step EmbeddedData.ReadInt32(10668)
-                    sSql = EmbeddedStrings.ReadString(19062) & tabla & EmbeddedStrings.ReadString(19338) & desc & EmbeddedStrings.ReadString(19377) & i
+                    sSql = EmbeddedStrings.ReadString(19062) & tabla & EmbeddedStrings.ReadString(19338) & anio & EmbeddedStrings.ReadString(19377) & i
                     If _dbConnection.idCliente > EmbeddedData.ReadInt32(10624) Then
                         sSql += EmbeddedStrings.ReadString(5561) & _dbConnection.idCliente
                         If _dbConnection.tienda > EmbeddedData.ReadInt32(10628) Then sSql += EmbeddedStrings.ReadString(5596) & _dbConnection.tienda

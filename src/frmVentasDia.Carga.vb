@@ -27,13 +27,13 @@ Partial Public Class frmVentasDia
     ''' lists and whose total LoadStatistics selects.
     ''' </summary>
     Private Sub OnKindButtonClick(sender As Object, e As EventArgs) Handles cmdAlbaranes.Click, cmdFactura.Click, cmdPresupuesto.Click
-        LimpiarBoties()
+        LimpiarBotones()
         sender.BackColor = Color.Yellow
         _selectedKind = sender.Text
         LoadSalesGrid()
     End Sub
 
-    Private Sub LimpiarBoties()
+    Private Sub LimpiarBotones()
         For Each boton As Button In {cmdAlbaranes, cmdPresupuesto, cmdFactura, cmdTickets, cmdVentasRec}
             boton.BackColor = cmdSalir.BackColor
         Next

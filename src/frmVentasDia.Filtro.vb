@@ -8,7 +8,7 @@ Partial Public Class frmVentasDia
     Inherits System.Windows.Forms.Form
 
     Private Sub OnTicketsButtonClick(sender As Object, e As EventArgs) Handles cmdTickets.Click
-        LimpiarBoties()
+        LimpiarBotones()
         cmdTickets.BackColor = Color.Yellow
         ' The query is stored before LoadSalesGrid so that the grid loads the list for the button
         ' just clicked.
@@ -17,7 +17,7 @@ Partial Public Class frmVentasDia
     End Sub
 
     Private Sub OnSalesRecButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdVentasRec.Click
-        LimpiarBoties()
+        LimpiarBotones()
         cmdVentasRec.BackColor = Color.Yellow
         _selectedKind = "select * from ""OrdersReceived"""
         LoadSalesGrid()

@@ -35,7 +35,7 @@ Partial Public Class frmVentasDia
         Return Cliente
     End Function
 
-    Private Sub OpenReport(sender As Object, e As EventArgs) Handles cmdAyuda.Click
+    Private Sub cmdAyuda_Click(sender As Object, e As EventArgs) Handles cmdAyuda.Click
         ' The manual path is the startup folder plus the lowercased title with its colons removed
         ' and ".pdf" added.
         If System.IO.File.Exists(Application.StartupPath + EmbeddedStrings.ReadString(5266) + LCase(Replace(lblTitulo.Text, ":", "")) + ".pdf") = True Then
